@@ -1,0 +1,77 @@
+Namespace BasicConcepts
+    Partial Public Class BC003_ReadingOffsets
+        Inherits ctlExample
+
+        Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+        Private WithEvents VSText As System.Windows.Forms.TextBox
+        Private WithEvents TexParkbrake As System.Windows.Forms.TextBox
+        Private WithEvents dataGridView2 As System.Windows.Forms.DataGridView
+        Friend WithEvents Comb_DEP As System.Windows.Forms.ComboBox
+        Friend WithEvents Comb_AR As System.Windows.Forms.ComboBox
+        Private WithEvents Label8 As System.Windows.Forms.Label
+        Private WithEvents Label9 As System.Windows.Forms.Label
+        Private WithEvents TexModelatc As System.Windows.Forms.TextBox
+        Private WithEvents Label11 As System.Windows.Forms.Label
+        Private WithEvents Label12 As System.Windows.Forms.Label
+        Friend WithEvents Clients As System.Windows.Forms.TextBox
+        Private WithEvents Texdoorstat As System.Windows.Forms.TextBox
+        Friend WithEvents Timer2 As System.Windows.Forms.Timer
+        Private WithEvents Label24 As System.Windows.Forms.Label
+        Friend WithEvents Comboheure As System.Windows.Forms.ComboBox
+        Private WithEvents duration As System.Windows.Forms.TextBox
+        Private WithEvents Label25 As System.Windows.Forms.Label
+        Private WithEvents Label26 As System.Windows.Forms.Label
+        Friend WithEvents btnStart As System.Windows.Forms.Button
+        Friend WithEvents lblElapsed As System.Windows.Forms.Label
+        Friend WithEvents Timer1 As System.Windows.Forms.Timer
+        Friend WithEvents stoppe As System.Windows.Forms.Button
+        Private WithEvents TextBox3 As System.Windows.Forms.TextBox
+        Friend WithEvents Combomin As System.Windows.Forms.ComboBox
+        Private WithEvents textPAUSEFS As System.Windows.Forms.TextBox
+        Private WithEvents newvol As System.Windows.Forms.Button
+        Private WithEvents Label21 As System.Windows.Forms.Label
+        Private WithEvents Label23 As System.Windows.Forms.Label
+        Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+        Private WithEvents ButtonGO As System.Windows.Forms.Button
+        Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+        Private WithEvents ANNULVOL As System.Windows.Forms.Button
+        Private WithEvents Enreg As System.Windows.Forms.Button
+        Friend WithEvents OACIBindingSource As System.Windows.Forms.BindingSource
+        Friend WithEvents SampleDataSet As Global.FSUIPCExampleCode_VB.SampleDataSet
+        Friend WithEvents OACITableAdapter As Global.FSUIPCExampleCode_VB.SampleDataSetTableAdapters.OACITableAdapter
+        Friend WithEvents NVol As System.Windows.Forms.TextBox
+        Private WithEvents Label10 As System.Windows.Forms.Label
+        Private WithEvents Button1 As System.Windows.Forms.Button
+        Friend WithEvents textreverse As System.Windows.Forms.TextBox
+        Friend WithEvents textspoiler As System.Windows.Forms.TextBox
+        Private WithEvents speedText As System.Windows.Forms.TextBox
+        Private WithEvents speedText1 As System.Windows.Forms.TextBox
+        Friend WithEvents OACI As System.Windows.Forms.TextBox
+        Friend WithEvents altitudeText As System.Windows.Forms.TextBox
+        Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+        Private WithEvents Label3 As System.Windows.Forms.Label
+        Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
+        Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
+        Private WithEvents Label36 As System.Windows.Forms.Label
+        Friend WithEvents RadioButton7 As System.Windows.Forms.RadioButton
+        Private WithEvents Label37 As System.Windows.Forms.Label
+        Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+        Private WithEvents Label45 As System.Windows.Forms.Label
+        Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+        Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+        Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+        Private WithEvents Label48 As System.Windows.Forms.Label
+        Private WithEvents Label49 As System.Windows.Forms.Label
+        Private WithEvents Label47 As System.Windows.Forms.Label
+        Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+        Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+        Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+        Private WithEvents Label54 As System.Windows.Forms.Label
+        Friend WithEvents mal As System.Windows.Forms.TextBox
+        Friend WithEvents bon As System.Windows.Forms.TextBox
+        Friend WithEvents ProgressBar2 As System.Windows.Forms.ProgressBar
+        Friend WithEvents ProgressBar4 As System.Windows.Forms.ProgressBar
+        Friend WithEvents ProgressBar3 As System.Windows.Forms.ProgressBar
+        Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    End Class
+End Namespace
