@@ -65,6 +65,7 @@ Partial Class BC004_WritingOffsets
         Me.btnSetStandardPressure.TabIndex = 13
         Me.btnSetStandardPressure.Text = "Set Standard Pressure (1013.25)"
         Me.btnSetStandardPressure.UseVisualStyleBackColor = True
+        AddHandler Me.btnSetStandardPressure.Click, AddressOf Me.btnSetStandardPressure_Click
         '
         'txtAltimeterPressure
         '
@@ -85,6 +86,7 @@ Partial Class BC004_WritingOffsets
         Me.chkAvionics.Text = "ON"
         Me.chkAvionics.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.chkAvionics.UseVisualStyleBackColor = True
+        AddHandler Me.chkAvionics.Click, AddressOf Me.chkAvionics_Click
         '
         'chkPause
         '
@@ -97,6 +99,7 @@ Partial Class BC004_WritingOffsets
         Me.chkPause.Text = "Paused"
         Me.chkPause.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.chkPause.UseVisualStyleBackColor = True
+        AddHandler Me.chkPause.Click, AddressOf Me.chkPause_Click
         '
         'label6
         '
