@@ -1,0 +1,100 @@
+Imports FSUIPC
+Imports FSUIPCExampleCode_VB.AirportDatabase
+Imports FSUIPCExampleCode_VB.TrafficServices
+
+Public Class TrafficTests
+
+    Private Shared Sub WriteFile(ByVal sim As Sim, ByVal name As String, ParamArray lines() As String)
+        File.WriteAllLines(Path.Combine(sim.Folder, name), lines)
+    End Sub
+
+    ''' <summary>The airports database is kept for the whole run of the program; a test starts as a new run does.</summary>
+    Private Shared Sub NewProgramRun()
+        GetType(FSUIPCConnection).GetField("_AirportsDatabase", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, New AirportsDatabase())
+    End Sub
+
+    <Fact>
+    Public Sub DB005LoadsTheAirportsAndListsTheDeparturesOfATypedCode()
+        NewProgramRun()
+        Using sim As New Sim()
+            WriteFile(sim, "traffic.txt", "AFR1;TaxiingOut;LFPG;LFMN;LFMN Nice, runway 04R;Gate F22",
+                      "AFR2;Cruising;LFPO;LFMN;LFMN Nice, runway 04L;Gate W4",
+                      "AFR3;Parked;LFPG;LFLL;LFLL Lyon, runway 35R;Gate E34")
+            sim.Open("AirportDatabase", GetType(DB005_IntegrationWithAITraffic))
+            sim.Connect()
+            Dim status = sim.Find(Of TextBox)("txtDBLoaded")
+            Dim update = sim.Find(Of Button)("btnUpdateAITraffic")
+            Assert.False(update.Enabled)
+
+            ' No airports in the simulator: not loaded, Load can be tried again
+            sim.Click("btnLoad")
+            Assert.Equal("Database Not Loaded", status.Text)
+            Assert.False(update.Enabled)
+
+            WriteFile(sim, "airports.txt", "# ICAO;name;latitude;longitude", "LFPG;Paris Charles de Gaulle;49.0097;2.5479",
+                      "LFPO;Paris Orly;48.7233;2.3794", "LFMN;Nice;43.6584;7.2159")
+            sim.Click("btnLoad")
+            Assert.Equal("Database Loaded (3 Airports)", status.Text)
+            Assert.True(update.Enabled)
+            Assert.False(sim.Find(Of Button)("btnLoad").Enabled)
+
+            Dim grid = sim.Find(Of DataGridView)("DGV_VOL")
+            Dim rows = Function() grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value))).ToList()
+            sim.Find(Of TextBox)("txtICAO").Text = "lfpg"
+            sim.Click("btnUpdateAITraffic")
+            Assert.Equal({"AFR1|TaxiingOut|LFMN Nice, runway 04R|Gate F22", "AFR3|Parked|LFLL Lyon, runway 35R|Gate E34"}, rows())
+
+            ' An unknown code leaves the rows as they were, though the traffic has changed
+            WriteFile(sim, "traffic.txt", "AFR3;Parked;LFPG;LFLL;LFLL Lyon, runway 35R;Gate E34")
+            sim.Find(Of TextBox)("txtICAO").Text = "ZZZZ"
+            sim.Click("btnUpdateAITraffic")
+            Assert.Equal({"AFR1|TaxiingOut|LFMN Nice, runway 04R|Gate F22", "AFR3|Parked|LFLL Lyon, runway 35R|Gate E34"}, rows())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AI001ListsEveryPlaneAndShowsTheSelectedOne()
+        Using sim As New Sim()
+            WriteFile(sim, "traffic.txt", "# ATC identifier;state;departure;arrival;arrival airport info;gate info",
+                      "AFR1;TaxiingOut;LFPG;LFMN;LFMN Nice, runway 04R;Gate F22",
+                      "EZY2;approaching;LFMN;LFPO;LFPO Orly, runway 06;Gate D12")
+            sim.Open("TrafficServices", GetType(AI001_GettingAITraffic))
+            Assert.False(sim.Find(Of Button)("btnGetAITraffic").Enabled)
+            sim.Connect()
+            sim.Click("btnGetAITraffic")
+            Dim list = sim.Find(Of ListView)("lvTraffic")
+            Dim items = Function() list.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
+            Assert.Equal({"AFR1|TaxiingOut|LFPG|LFMN", "EZY2|Approaching|LFMN|LFPO"}, items())
+
+            list.Items(1).Selected = True
+            Dim shown = CType(sim.Find(Of PropertyGrid)("propertyGrid1").SelectedObject, AIPlaneInfo)
+            Assert.Equal("EZY2", shown.ATCIdentifier)
+            Assert.Equal("Gate D12", shown.GateInfo)
+
+            ' The traffic changes in the simulator; the button shows it, each plane once
+            WriteFile(sim, "traffic.txt", "EZY2;Landing;LFMN;LFPO;LFPO Orly, runway 06;Gate D12")
+            sim.Click("btnGetAITraffic")
+            Assert.Equal({"EZY2|Landing|LFMN|LFPO"}, items())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InRangeKeepsOnlyAirportsWithinTheDistanceNearestFirst()
+        ' At 60 degrees north a degree of longitude is half a degree of latitude long
+        Using sim As New Sim("6010=60.0", "6018=10.0")
+            WriteFile(sim, "airports.txt", "FAR1;Out of range;60.09;10.0", "EAST;4.8 NM east;60.0;10.16",
+                      "NRTH;3 NM north;60.05;10.0", "HOME;At the aircraft;60.0;10.0", "SWST;0.7 NM southwest;59.99;9.99",
+                      "WEST;5.4 NM west;60.0;9.82")
+            sim.Connect()
+            Dim db As New AirportsDatabase()
+            db.Load()
+            db.SetReferenceLocation()
+            Dim grid As New DataGridView()
+            sim.Main.Controls.Add(grid)
+            ' Bound as BC003 binds it: row 0, cell 0 is the nearest airport's code
+            grid.DataSource = db.Airports.InRangeOfNauticalMiles(5)
+            Assert.Equal({"HOME", "SWST", "NRTH", "EAST"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value))
+        End Using
+    End Sub
+
+End Class
