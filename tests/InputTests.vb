@@ -60,9 +60,10 @@ Public Class InputTests
             sim.Open("InputServices", GetType(IS003_MenuItems))
             sim.Connect()
             sim.Click("chkAddMenuItems")
-            Dim lines = File.ReadAllLines(menu).Where(Function(l) Not l.StartsWith("#")).Select(Function(l) l.Trim())
-            Assert.Equal({"selected=", "Start=Start Flight", "Stop=Stop Flight (pauses)", "Colour=Set Colour",
-                          "None=None", "Red=Red", "Green=Green", "Blue=Blue"}, lines)
+            Dim items = Function() File.ReadAllLines(menu).Where(Function(l) Not l.StartsWith("#")).Select(Function(l) l.Trim()).ToArray()
+            Dim added = {"selected=", "Start=Start Flight", "Stop=Stop Flight (pauses)", "Colour=Set Colour",
+                         "None=None", "Red=Red", "Green=Green", "Blue=Blue"}
+            Assert.Equal(added, items())
 
             ' A person selects an item in the simulator's menu; the next check takes it
             Dim selectItem = Sub(id As String)
@@ -97,9 +98,11 @@ Public Class InputTests
             selectItem("None")
             Assert.Equal(Drawing.SystemColors.Control, colour.BackColor)
 
-            ' Unchecked: the items leave the simulator's menu
+            ' Unchecked: the items leave the simulator's menu, sub items too; checked again: back once
             sim.Click("chkAddMenuItems")
-            Assert.Equal({"selected="}, File.ReadAllLines(menu).Where(Function(l) Not l.StartsWith("#")))
+            Assert.Equal({"selected="}, items())
+            sim.Click("chkAddMenuItems")
+            Assert.Equal(added, items())
         End Using
     End Sub
 
