@@ -58,6 +58,8 @@ Partial Public Class FSUIPCConnection
         Dim area As New OffsetArea(SimFile("offsets.txt"))
         area.Write(&H3114, parameter.ToString(CultureInfo.InvariantCulture))
         area.Write(&H3110, control.ToString(CultureInfo.InvariantCulture))
+        ' As the simulator does, PAUSE_OFF takes the pause off
+        If control = FsControl.PAUSE_OFF Then area.Write(&H262, "0")
         area.Save()
     End Sub
 
