@@ -68,7 +68,9 @@ Public Class Sim
                                Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
                                If dialog Is Nothing Then Return
                                t.Stop()
-                               DialogText = String.Join(" ", dialog.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & dialog.Text
+                               ' Mono draws a message box's text itself and keeps it in a field of the dialog
+                               DialogText = String.Join(" ", dialog.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                                                          Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.GetValue(dialog)))
                                dialog.DialogResult = result
                            End Sub
         t.Start()

@@ -10,27 +10,6 @@ Public Class WeatherTests
         Return sim
     End Function
 
-    ''' <summary>
-    ''' Answers the next message box with OK and returns its message once it has been shown. Mono's
-    ''' message box draws its text itself (no control holds it), so the text is taken from its fields.
-    ''' </summary>
-    Private Shared Function AnswerWarning(ByVal click As Action) As String
-        Dim message As String = Nothing
-        Dim t As New Timer() With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                               If dialog Is Nothing Then Return
-                               t.Stop()
-                               message = String.Join(" ", dialog.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-                                                          Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.GetValue(dialog)))
-                               dialog.DialogResult = DialogResult.OK
-                           End Sub
-        t.Start()
-        click()
-        t.Dispose()
-        Return message
-    End Function
-
     <Fact>
     Public Sub WS001ShowsTheWeatherAtTheAircraftAndAtAStation()
         Using sim = WithWeather("[GLOBAL]", "wind=5 12", "wind=270 30", "temperature=15 9", "pressure=1013.25", "visibility=20",
@@ -53,7 +32,9 @@ Public Class WeatherTests
 
             ' An unknown station: a warning naming it, the boxes as they were
             sim.Find(Of TextBox)("txtICAO").Text = "EGLL"
-            Assert.Contains("EGLL", AnswerWarning(Sub() sim.Click("btnGetWeatherAtAirport")))
+            sim.Answer(DialogResult.OK)
+            sim.Click("btnGetWeatherAtAirport")
+            Assert.Contains("EGLL", sim.DialogText)
             Assert.Equal("7kts @ 220|No data|1000mb (29.53 inHg)|9km (5NM)", shown())
         End Using
     End Sub
@@ -104,7 +85,9 @@ Public Class WeatherTests
 
             ' An unknown station: a warning naming it
             icao.Text = "EGLL"
-            Assert.Contains("EGLL", AnswerWarning(Sub() sim.Click("btnAddRain")))
+            sim.Answer(DialogResult.OK)
+            sim.Click("btnAddRain")
+            Assert.Contains("EGLL", sim.DialogText)
         End Using
     End Sub
 
