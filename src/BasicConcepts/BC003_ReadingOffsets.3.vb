@@ -139,12 +139,12 @@ Partial Public Class BC003_ReadingOffsets
         nearbyAirports = nearbyAirports.InRangeOfNauticalMiles(5)
 
         dataGridView2.DataSource = nearbyAirports
-        Dim sconnetion3 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\Sample.accdb;Persist Security Info=True"
-        Dim oleDbConnection3 As OleDb.OleDbConnection = New OleDb.OleDbConnection(sconnetion3)
+        Dim sconnetion3 As String = "Data Source=|DataDirectory|Sample.db"
+        Dim oleDbConnection3 As Mono.Data.Sqlite.SqliteConnection = New Mono.Data.Sqlite.SqliteConnection(sconnetion3)
         oleDbConnection3.Open()
 
-        Dim oleDbCommand15 As OleDb.OleDbCommand = New OleDb.OleDbCommand("SELECT * FROM PILOTE ORDER BY PILOT ASC", oleDbConnection3)
-        Dim oleDbDataReader15 As OleDb.OleDbDataReader = oleDbCommand15.ExecuteReader()
+        Dim oleDbCommand15 As Mono.Data.Sqlite.SqliteCommand = New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM PILOTE ORDER BY PILOT ASC", oleDbConnection3)
+        Dim oleDbDataReader15 As Mono.Data.Sqlite.SqliteDataReader = oleDbCommand15.ExecuteReader()
 
 
         While oleDbDataReader15.Read()
@@ -174,18 +174,18 @@ Partial Public Class BC003_ReadingOffsets
 
         ' Row 0 of this grid is read at the end of this method as the default departure airport.
         dataGridView2.DataSource = nearbyAirports
-        Dim sconnetion3 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\Sample.accdb;Persist Security Info=True"
-        Dim oleDbConnection3 As OleDb.OleDbConnection = New OleDb.OleDbConnection(sconnetion3)
+        Dim sconnetion3 As String = "Data Source=|DataDirectory|Sample.db"
+        Dim oleDbConnection3 As Mono.Data.Sqlite.SqliteConnection = New Mono.Data.Sqlite.SqliteConnection(sconnetion3)
         oleDbConnection3.Open()
 
         'On remplit les combobox de depart et d'arrivee avec les aeroports, terrain = nom alphabetique
         '---------------------------------------------------------------------------------------------------
-        Dim oleDbCommand2 As OleDb.OleDbCommand = New OleDb.OleDbCommand("SELECT * FROM OACI ORDER BY terrain ASC", oleDbConnection3)
+        Dim oleDbCommand2 As Mono.Data.Sqlite.SqliteCommand = New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM OACI ORDER BY terrain ASC", oleDbConnection3)
 
-        Dim oleDbCommand15 As OleDb.OleDbCommand = New OleDb.OleDbCommand("SELECT * FROM PILOTE ORDER BY PILOT ASC", oleDbConnection3)
+        Dim oleDbCommand15 As Mono.Data.Sqlite.SqliteCommand = New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM PILOTE ORDER BY PILOT ASC", oleDbConnection3)
         ' A connection has one open reader at a time here, so oleDbDataReader2 is closed before
         ' the pilot command runs.
-        Dim oleDbDataReader2 As OleDb.OleDbDataReader = oleDbCommand2.ExecuteReader()
+        Dim oleDbDataReader2 As Mono.Data.Sqlite.SqliteDataReader = oleDbCommand2.ExecuteReader()
 
         While oleDbDataReader2.Read()
             ' Column 1 of OACI fills both lists, so departure and destination offer the same
@@ -195,7 +195,7 @@ Partial Public Class BC003_ReadingOffsets
         End While
         oleDbDataReader2.Close()
 
-        Dim oleDbDataReader15 As OleDb.OleDbDataReader = oleDbCommand15.ExecuteReader()
+        Dim oleDbDataReader15 As Mono.Data.Sqlite.SqliteDataReader = oleDbCommand15.ExecuteReader()
 
 
         While oleDbDataReader15.Read()
