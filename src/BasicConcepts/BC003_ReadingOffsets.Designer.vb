@@ -161,7 +161,7 @@ Namespace BasicConcepts
             Me.GroupBox3.Controls.Add(Me.VSText)
             Me.GroupBox3.Location = New System.Drawing.Point(5, 5)
             Me.GroupBox3.Name = "GroupBox3"
-            Me.GroupBox3.Size = New System.Drawing.Size(285, 455)
+            Me.GroupBox3.Size = New System.Drawing.Size(250, 455)
             Me.GroupBox3.TabIndex = 0
             Me.GroupBox3.Text = "Avion"
             '
@@ -169,272 +169,272 @@ Namespace BasicConcepts
             '
             Me.Label8.Location = New System.Drawing.Point(8, 25)
             Me.Label8.Name = "Label8"
-            Me.Label8.Size = New System.Drawing.Size(128, 15)
+            Me.Label8.Size = New System.Drawing.Size(125, 15)
             Me.Label8.TabIndex = 1
             Me.Label8.Text = "Vitesse (kts)"
             '
             'txtAirspeed
             '
             Me.txtAirspeed.ReadOnly = True
-            Me.txtAirspeed.Location = New System.Drawing.Point(140, 22)
+            Me.txtAirspeed.Location = New System.Drawing.Point(135, 22)
             Me.txtAirspeed.Name = "txtAirspeed"
-            Me.txtAirspeed.Size = New System.Drawing.Size(135, 20)
+            Me.txtAirspeed.Size = New System.Drawing.Size(105, 20)
             Me.txtAirspeed.TabIndex = 2
             '
             'Label9
             '
             Me.Label9.Location = New System.Drawing.Point(8, 50)
             Me.Label9.Name = "Label9"
-            Me.Label9.Size = New System.Drawing.Size(128, 15)
+            Me.Label9.Size = New System.Drawing.Size(125, 15)
             Me.Label9.TabIndex = 3
             Me.Label9.Text = "Vitesse verticale (ft/min)"
             '
             'txtVerticalSpeed
             '
             Me.txtVerticalSpeed.ReadOnly = True
-            Me.txtVerticalSpeed.Location = New System.Drawing.Point(140, 47)
+            Me.txtVerticalSpeed.Location = New System.Drawing.Point(135, 47)
             Me.txtVerticalSpeed.Name = "txtVerticalSpeed"
-            Me.txtVerticalSpeed.Size = New System.Drawing.Size(135, 20)
+            Me.txtVerticalSpeed.Size = New System.Drawing.Size(105, 20)
             Me.txtVerticalSpeed.TabIndex = 4
             '
             'Label11
             '
             Me.Label11.Location = New System.Drawing.Point(8, 75)
             Me.Label11.Name = "Label11"
-            Me.Label11.Size = New System.Drawing.Size(128, 15)
+            Me.Label11.Size = New System.Drawing.Size(125, 15)
             Me.Label11.TabIndex = 5
             Me.Label11.Text = "Altitude (ft)"
             '
             'altitudeText
             '
             Me.altitudeText.ReadOnly = True
-            Me.altitudeText.Location = New System.Drawing.Point(140, 72)
+            Me.altitudeText.Location = New System.Drawing.Point(135, 72)
             Me.altitudeText.Name = "altitudeText"
-            Me.altitudeText.Size = New System.Drawing.Size(135, 20)
+            Me.altitudeText.Size = New System.Drawing.Size(105, 20)
             Me.altitudeText.TabIndex = 6
             '
             'Label12
             '
             Me.Label12.Location = New System.Drawing.Point(8, 100)
             Me.Label12.Name = "Label12"
-            Me.Label12.Size = New System.Drawing.Size(128, 15)
+            Me.Label12.Size = New System.Drawing.Size(125, 15)
             Me.Label12.TabIndex = 7
             Me.Label12.Text = "Au sol"
             '
             'txtOnGround
             '
             Me.txtOnGround.ReadOnly = True
-            Me.txtOnGround.Location = New System.Drawing.Point(140, 97)
+            Me.txtOnGround.Location = New System.Drawing.Point(135, 97)
             Me.txtOnGround.Name = "txtOnGround"
-            Me.txtOnGround.Size = New System.Drawing.Size(135, 20)
+            Me.txtOnGround.Size = New System.Drawing.Size(105, 20)
             Me.txtOnGround.TabIndex = 8
             '
             'Label21
             '
             Me.Label21.Location = New System.Drawing.Point(8, 125)
             Me.Label21.Name = "Label21"
-            Me.Label21.Size = New System.Drawing.Size(128, 15)
+            Me.Label21.Size = New System.Drawing.Size(125, 15)
             Me.Label21.TabIndex = 9
             Me.Label21.Text = "Frein de parking"
             '
             'TexParkbrake
             '
             Me.TexParkbrake.ReadOnly = True
-            Me.TexParkbrake.Location = New System.Drawing.Point(140, 122)
+            Me.TexParkbrake.Location = New System.Drawing.Point(135, 122)
             Me.TexParkbrake.Name = "TexParkbrake"
-            Me.TexParkbrake.Size = New System.Drawing.Size(135, 20)
+            Me.TexParkbrake.Size = New System.Drawing.Size(105, 20)
             Me.TexParkbrake.TabIndex = 10
             '
             'Label23
             '
             Me.Label23.Location = New System.Drawing.Point(8, 150)
             Me.Label23.Name = "Label23"
-            Me.Label23.Size = New System.Drawing.Size(128, 15)
+            Me.Label23.Size = New System.Drawing.Size(125, 15)
             Me.Label23.TabIndex = 11
             Me.Label23.Text = "Pause"
             '
             'textPAUSEFS
             '
             Me.textPAUSEFS.ReadOnly = True
-            Me.textPAUSEFS.Location = New System.Drawing.Point(140, 147)
+            Me.textPAUSEFS.Location = New System.Drawing.Point(135, 147)
             Me.textPAUSEFS.Name = "textPAUSEFS"
-            Me.textPAUSEFS.Size = New System.Drawing.Size(135, 20)
+            Me.textPAUSEFS.Size = New System.Drawing.Size(105, 20)
             Me.textPAUSEFS.TabIndex = 12
             '
             'label5
             '
             Me.label5.Location = New System.Drawing.Point(8, 175)
             Me.label5.Name = "label5"
-            Me.label5.Size = New System.Drawing.Size(128, 15)
+            Me.label5.Size = New System.Drawing.Size(125, 15)
             Me.label5.TabIndex = 13
             Me.label5.Text = "Type d'avion"
             '
             'txtAircraftType
             '
             Me.txtAircraftType.ReadOnly = True
-            Me.txtAircraftType.Location = New System.Drawing.Point(140, 172)
+            Me.txtAircraftType.Location = New System.Drawing.Point(135, 172)
             Me.txtAircraftType.Name = "txtAircraftType"
-            Me.txtAircraftType.Size = New System.Drawing.Size(135, 20)
+            Me.txtAircraftType.Size = New System.Drawing.Size(105, 20)
             Me.txtAircraftType.TabIndex = 14
             '
             'Label24
             '
             Me.Label24.Location = New System.Drawing.Point(8, 200)
             Me.Label24.Name = "Label24"
-            Me.Label24.Size = New System.Drawing.Size(128, 15)
+            Me.Label24.Size = New System.Drawing.Size(125, 15)
             Me.Label24.TabIndex = 15
             Me.Label24.Text = "Modèle ATC"
             '
             'TexModelatc
             '
             Me.TexModelatc.ReadOnly = True
-            Me.TexModelatc.Location = New System.Drawing.Point(140, 197)
+            Me.TexModelatc.Location = New System.Drawing.Point(135, 197)
             Me.TexModelatc.Name = "TexModelatc"
-            Me.TexModelatc.Size = New System.Drawing.Size(135, 20)
+            Me.TexModelatc.Size = New System.Drawing.Size(105, 20)
             Me.TexModelatc.TabIndex = 16
             '
             'Label25
             '
             Me.Label25.Location = New System.Drawing.Point(8, 225)
             Me.Label25.Name = "Label25"
-            Me.Label25.Size = New System.Drawing.Size(128, 15)
+            Me.Label25.Size = New System.Drawing.Size(125, 15)
             Me.Label25.TabIndex = 17
             Me.Label25.Text = "Portes"
             '
             'Texdoorstat
             '
             Me.Texdoorstat.ReadOnly = True
-            Me.Texdoorstat.Location = New System.Drawing.Point(140, 222)
+            Me.Texdoorstat.Location = New System.Drawing.Point(135, 222)
             Me.Texdoorstat.Name = "Texdoorstat"
-            Me.Texdoorstat.Size = New System.Drawing.Size(135, 20)
+            Me.Texdoorstat.Size = New System.Drawing.Size(105, 20)
             Me.Texdoorstat.TabIndex = 18
             '
             'Label26
             '
             Me.Label26.Location = New System.Drawing.Point(8, 250)
             Me.Label26.Name = "Label26"
-            Me.Label26.Size = New System.Drawing.Size(128, 15)
+            Me.Label26.Size = New System.Drawing.Size(125, 15)
             Me.Label26.TabIndex = 19
             Me.Label26.Text = "Pushback"
             '
             'textpush
             '
             Me.textpush.ReadOnly = True
-            Me.textpush.Location = New System.Drawing.Point(140, 247)
+            Me.textpush.Location = New System.Drawing.Point(135, 247)
             Me.textpush.Name = "textpush"
-            Me.textpush.Size = New System.Drawing.Size(135, 20)
+            Me.textpush.Size = New System.Drawing.Size(105, 20)
             Me.textpush.TabIndex = 20
             '
             'Label3
             '
             Me.Label3.Location = New System.Drawing.Point(8, 275)
             Me.Label3.Name = "Label3"
-            Me.Label3.Size = New System.Drawing.Size(128, 15)
+            Me.Label3.Size = New System.Drawing.Size(125, 15)
             Me.Label3.TabIndex = 21
             Me.Label3.Text = "Décollage"
             '
             'takeoffText
             '
             Me.takeoffText.ReadOnly = True
-            Me.takeoffText.Location = New System.Drawing.Point(140, 272)
+            Me.takeoffText.Location = New System.Drawing.Point(135, 272)
             Me.takeoffText.Name = "takeoffText"
-            Me.takeoffText.Size = New System.Drawing.Size(135, 20)
+            Me.takeoffText.Size = New System.Drawing.Size(105, 20)
             Me.takeoffText.TabIndex = 22
             '
             'Label36
             '
             Me.Label36.Location = New System.Drawing.Point(8, 300)
             Me.Label36.Name = "Label36"
-            Me.Label36.Size = New System.Drawing.Size(128, 15)
+            Me.Label36.Size = New System.Drawing.Size(125, 15)
             Me.Label36.TabIndex = 23
             Me.Label36.Text = "Crash"
             '
             'textcrash
             '
             Me.textcrash.ReadOnly = True
-            Me.textcrash.Location = New System.Drawing.Point(140, 297)
+            Me.textcrash.Location = New System.Drawing.Point(135, 297)
             Me.textcrash.Name = "textcrash"
-            Me.textcrash.Size = New System.Drawing.Size(135, 20)
+            Me.textcrash.Size = New System.Drawing.Size(105, 20)
             Me.textcrash.TabIndex = 24
             '
             'Label37
             '
             Me.Label37.Location = New System.Drawing.Point(8, 325)
             Me.Label37.Name = "Label37"
-            Me.Label37.Size = New System.Drawing.Size(128, 15)
+            Me.Label37.Size = New System.Drawing.Size(125, 15)
             Me.Label37.TabIndex = 25
             Me.Label37.Text = "Spoilers"
             '
             'textspoiler
             '
             Me.textspoiler.ReadOnly = True
-            Me.textspoiler.Location = New System.Drawing.Point(140, 322)
+            Me.textspoiler.Location = New System.Drawing.Point(135, 322)
             Me.textspoiler.Name = "textspoiler"
-            Me.textspoiler.Size = New System.Drawing.Size(135, 20)
+            Me.textspoiler.Size = New System.Drawing.Size(105, 20)
             Me.textspoiler.TabIndex = 26
             '
             'Label10
             '
             Me.Label10.Location = New System.Drawing.Point(8, 350)
             Me.Label10.Name = "Label10"
-            Me.Label10.Size = New System.Drawing.Size(128, 15)
+            Me.Label10.Size = New System.Drawing.Size(125, 15)
             Me.Label10.TabIndex = 27
             Me.Label10.Text = "Approche"
             '
             'textapproach
             '
             Me.textapproach.ReadOnly = True
-            Me.textapproach.Location = New System.Drawing.Point(140, 347)
+            Me.textapproach.Location = New System.Drawing.Point(135, 347)
             Me.textapproach.Name = "textapproach"
-            Me.textapproach.Size = New System.Drawing.Size(135, 20)
+            Me.textapproach.Size = New System.Drawing.Size(105, 20)
             Me.textapproach.TabIndex = 28
             '
             'Label54
             '
             Me.Label54.Location = New System.Drawing.Point(8, 375)
             Me.Label54.Name = "Label54"
-            Me.Label54.Size = New System.Drawing.Size(128, 15)
+            Me.Label54.Size = New System.Drawing.Size(125, 15)
             Me.Label54.TabIndex = 29
             Me.Label54.Text = "Météo"
             '
             'Textweather
             '
             Me.Textweather.ReadOnly = True
-            Me.Textweather.Location = New System.Drawing.Point(140, 372)
+            Me.Textweather.Location = New System.Drawing.Point(135, 372)
             Me.Textweather.Name = "Textweather"
-            Me.Textweather.Size = New System.Drawing.Size(135, 20)
+            Me.Textweather.Size = New System.Drawing.Size(105, 20)
             Me.Textweather.TabIndex = 30
             '
             'Label51
             '
             Me.Label51.Location = New System.Drawing.Point(8, 400)
             Me.Label51.Name = "Label51"
-            Me.Label51.Size = New System.Drawing.Size(128, 15)
+            Me.Label51.Size = New System.Drawing.Size(125, 15)
             Me.Label51.TabIndex = 31
             Me.Label51.Text = "Turbulences"
             '
             'Texturbulence
             '
             Me.Texturbulence.ReadOnly = True
-            Me.Texturbulence.Location = New System.Drawing.Point(140, 397)
+            Me.Texturbulence.Location = New System.Drawing.Point(135, 397)
             Me.Texturbulence.Name = "Texturbulence"
-            Me.Texturbulence.Size = New System.Drawing.Size(135, 20)
+            Me.Texturbulence.Size = New System.Drawing.Size(105, 20)
             Me.Texturbulence.TabIndex = 32
             '
             'Label15
             '
             Me.Label15.Location = New System.Drawing.Point(8, 425)
             Me.Label15.Name = "Label15"
-            Me.Label15.Size = New System.Drawing.Size(128, 15)
+            Me.Label15.Size = New System.Drawing.Size(125, 15)
             Me.Label15.TabIndex = 33
             Me.Label15.Text = "Vs au toucher (ft/min)"
             '
             'VSText
             '
             Me.VSText.ReadOnly = True
-            Me.VSText.Location = New System.Drawing.Point(140, 422)
+            Me.VSText.Location = New System.Drawing.Point(135, 422)
             Me.VSText.Name = "VSText"
-            Me.VSText.Size = New System.Drawing.Size(135, 20)
+            Me.VSText.Size = New System.Drawing.Size(105, 20)
             Me.VSText.TabIndex = 34
             '
             'GroupBox4
@@ -467,9 +467,9 @@ Namespace BasicConcepts
             Me.GroupBox4.Controls.Add(Me.Enreg)
             Me.GroupBox4.Controls.Add(Me.capDate)
             Me.GroupBox4.Controls.Add(Me.DateTimePicker1)
-            Me.GroupBox4.Location = New System.Drawing.Point(295, 5)
+            Me.GroupBox4.Location = New System.Drawing.Point(260, 5)
             Me.GroupBox4.Name = "GroupBox4"
-            Me.GroupBox4.Size = New System.Drawing.Size(290, 455)
+            Me.GroupBox4.Size = New System.Drawing.Size(270, 455)
             Me.GroupBox4.TabIndex = 35
             Me.GroupBox4.Text = "Plan de vol"
             '
@@ -477,16 +477,16 @@ Namespace BasicConcepts
             '
             Me.newvol.Location = New System.Drawing.Point(10, 20)
             Me.newvol.Name = "newvol"
-            Me.newvol.Size = New System.Drawing.Size(130, 30)
+            Me.newvol.Size = New System.Drawing.Size(120, 30)
             Me.newvol.TabIndex = 36
             Me.newvol.Text = "NOUVEAU VOL"
             Me.newvol.UseVisualStyleBackColor = True
             '
             'ANNULVOL
             '
-            Me.ANNULVOL.Location = New System.Drawing.Point(150, 20)
+            Me.ANNULVOL.Location = New System.Drawing.Point(140, 20)
             Me.ANNULVOL.Name = "ANNULVOL"
-            Me.ANNULVOL.Size = New System.Drawing.Size(130, 30)
+            Me.ANNULVOL.Size = New System.Drawing.Size(120, 30)
             Me.ANNULVOL.TabIndex = 37
             Me.ANNULVOL.Text = "ANNULER"
             Me.ANNULVOL.UseVisualStyleBackColor = True
@@ -503,7 +503,7 @@ Namespace BasicConcepts
             '
             Me.Pilot.Location = New System.Drawing.Point(110, 60)
             Me.Pilot.Name = "Pilot"
-            Me.Pilot.Size = New System.Drawing.Size(140, 21)
+            Me.Pilot.Size = New System.Drawing.Size(120, 21)
             Me.Pilot.TabIndex = 39
             AddHandler Me.Pilot.KeyPress, AddressOf Me.Pilot_KeyPress
             '
@@ -512,7 +512,7 @@ Namespace BasicConcepts
             Me.PictureBox1.Image = System.Drawing.SystemIcons.Information.ToBitmap()
             Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
             Me.PictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
-            Me.PictureBox1.Location = New System.Drawing.Point(256, 60)
+            Me.PictureBox1.Location = New System.Drawing.Point(236, 60)
             Me.PictureBox1.Name = "PictureBox1"
             Me.PictureBox1.Size = New System.Drawing.Size(24, 21)
             Me.PictureBox1.TabIndex = 40
@@ -530,7 +530,7 @@ Namespace BasicConcepts
             '
             Me.NVol.Location = New System.Drawing.Point(110, 87)
             Me.NVol.Name = "NVol"
-            Me.NVol.Size = New System.Drawing.Size(170, 21)
+            Me.NVol.Size = New System.Drawing.Size(150, 21)
             Me.NVol.TabIndex = 42
             '
             'capDep
@@ -545,7 +545,7 @@ Namespace BasicConcepts
             '
             Me.Comb_DEP.Location = New System.Drawing.Point(110, 114)
             Me.Comb_DEP.Name = "Comb_DEP"
-            Me.Comb_DEP.Size = New System.Drawing.Size(170, 21)
+            Me.Comb_DEP.Size = New System.Drawing.Size(150, 21)
             Me.Comb_DEP.TabIndex = 44
             '
             'capAr
@@ -560,7 +560,7 @@ Namespace BasicConcepts
             '
             Me.Comb_AR.Location = New System.Drawing.Point(110, 141)
             Me.Comb_AR.Name = "Comb_AR"
-            Me.Comb_AR.Size = New System.Drawing.Size(170, 21)
+            Me.Comb_AR.Size = New System.Drawing.Size(150, 21)
             Me.Comb_AR.TabIndex = 46
             '
             'capClients
@@ -575,7 +575,7 @@ Namespace BasicConcepts
             '
             Me.Clients.Location = New System.Drawing.Point(110, 168)
             Me.Clients.Name = "Clients"
-            Me.Clients.Size = New System.Drawing.Size(170, 21)
+            Me.Clients.Size = New System.Drawing.Size(150, 21)
             Me.Clients.TabIndex = 48
             '
             'capDuree
@@ -591,29 +591,29 @@ Namespace BasicConcepts
             Me.Comboheure.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23"})
             Me.Comboheure.Location = New System.Drawing.Point(110, 195)
             Me.Comboheure.Name = "Comboheure"
-            Me.Comboheure.Size = New System.Drawing.Size(55, 21)
+            Me.Comboheure.Size = New System.Drawing.Size(48, 21)
             Me.Comboheure.TabIndex = 50
             '
             'Combomin
             '
             Me.Combomin.Items.AddRange(New Object() {"00", "01", "02", "03", "04", "05", "06", "07", "08", "09", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31", "32", "33", "34", "35", "36", "37", "38", "39", "40", "41", "42", "43", "44", "45", "46", "47", "48", "49", "50", "51", "52", "53", "54", "55", "56", "57", "58", "59"})
-            Me.Combomin.Location = New System.Drawing.Point(170, 195)
+            Me.Combomin.Location = New System.Drawing.Point(162, 195)
             Me.Combomin.Name = "Combomin"
-            Me.Combomin.Size = New System.Drawing.Size(55, 21)
+            Me.Combomin.Size = New System.Drawing.Size(48, 21)
             Me.Combomin.TabIndex = 51
             '
             'duration
             '
-            Me.duration.Location = New System.Drawing.Point(230, 195)
+            Me.duration.Location = New System.Drawing.Point(214, 195)
             Me.duration.Name = "duration"
-            Me.duration.Size = New System.Drawing.Size(50, 20)
+            Me.duration.Size = New System.Drawing.Size(46, 20)
             Me.duration.TabIndex = 52
             '
             'ButtonGO
             '
             Me.ButtonGO.Location = New System.Drawing.Point(10, 225)
             Me.ButtonGO.Name = "ButtonGO"
-            Me.ButtonGO.Size = New System.Drawing.Size(270, 30)
+            Me.ButtonGO.Size = New System.Drawing.Size(250, 30)
             Me.ButtonGO.TabIndex = 53
             Me.ButtonGO.Text = "VOL"
             Me.ButtonGO.UseVisualStyleBackColor = True
@@ -631,7 +631,7 @@ Namespace BasicConcepts
             Me.lblElapsed.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
             Me.lblElapsed.Location = New System.Drawing.Point(110, 265)
             Me.lblElapsed.Name = "lblElapsed"
-            Me.lblElapsed.Size = New System.Drawing.Size(170, 20)
+            Me.lblElapsed.Size = New System.Drawing.Size(150, 20)
             Me.lblElapsed.TabIndex = 55
             Me.lblElapsed.Text = "00:00:00"
             '
@@ -648,7 +648,7 @@ Namespace BasicConcepts
             Me.TextBox3.ReadOnly = True
             Me.TextBox3.Location = New System.Drawing.Point(110, 292)
             Me.TextBox3.Name = "TextBox3"
-            Me.TextBox3.Size = New System.Drawing.Size(170, 21)
+            Me.TextBox3.Size = New System.Drawing.Size(150, 21)
             Me.TextBox3.TabIndex = 57
             '
             'stoppe
@@ -656,7 +656,7 @@ Namespace BasicConcepts
             Me.stoppe.Enabled = False
             Me.stoppe.Location = New System.Drawing.Point(10, 320)
             Me.stoppe.Name = "stoppe"
-            Me.stoppe.Size = New System.Drawing.Size(130, 28)
+            Me.stoppe.Size = New System.Drawing.Size(120, 28)
             Me.stoppe.TabIndex = 58
             Me.stoppe.Text = "Pause"
             Me.stoppe.UseVisualStyleBackColor = True
@@ -664,9 +664,9 @@ Namespace BasicConcepts
             'btnStart
             '
             Me.btnStart.Visible = False
-            Me.btnStart.Location = New System.Drawing.Point(150, 320)
+            Me.btnStart.Location = New System.Drawing.Point(140, 320)
             Me.btnStart.Name = "btnStart"
-            Me.btnStart.Size = New System.Drawing.Size(130, 28)
+            Me.btnStart.Size = New System.Drawing.Size(120, 28)
             Me.btnStart.TabIndex = 59
             Me.btnStart.Text = "Start"
             Me.btnStart.UseVisualStyleBackColor = True
@@ -675,14 +675,14 @@ Namespace BasicConcepts
             '
             Me.ProgressBar1.Location = New System.Drawing.Point(10, 355)
             Me.ProgressBar1.Name = "ProgressBar1"
-            Me.ProgressBar1.Size = New System.Drawing.Size(270, 18)
+            Me.ProgressBar1.Size = New System.Drawing.Size(250, 18)
             Me.ProgressBar1.TabIndex = 60
             '
             'Enreg
             '
             Me.Enreg.Location = New System.Drawing.Point(10, 380)
             Me.Enreg.Name = "Enreg"
-            Me.Enreg.Size = New System.Drawing.Size(270, 30)
+            Me.Enreg.Size = New System.Drawing.Size(250, 30)
             Me.Enreg.TabIndex = 61
             Me.Enreg.Text = "TERMINER LE VOL"
             Me.Enreg.UseVisualStyleBackColor = True
@@ -700,7 +700,7 @@ Namespace BasicConcepts
             Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.Short
             Me.DateTimePicker1.Location = New System.Drawing.Point(110, 420)
             Me.DateTimePicker1.Name = "DateTimePicker1"
-            Me.DateTimePicker1.Size = New System.Drawing.Size(170, 21)
+            Me.DateTimePicker1.Size = New System.Drawing.Size(150, 21)
             Me.DateTimePicker1.TabIndex = 63
             '
             'GroupBox10
@@ -719,9 +719,9 @@ Namespace BasicConcepts
             Me.GroupBox10.Controls.Add(Me.Label6)
             Me.GroupBox10.Controls.Add(Me.Label13)
             Me.GroupBox10.Controls.Add(Me.LabelTot)
-            Me.GroupBox10.Location = New System.Drawing.Point(590, 5)
+            Me.GroupBox10.Location = New System.Drawing.Point(535, 5)
             Me.GroupBox10.Name = "GroupBox10"
-            Me.GroupBox10.Size = New System.Drawing.Size(280, 455)
+            Me.GroupBox10.Size = New System.Drawing.Size(250, 455)
             Me.GroupBox10.TabIndex = 64
             Me.GroupBox10.Text = "Service en cabine"
             '
@@ -729,7 +729,7 @@ Namespace BasicConcepts
             '
             Me.RadioButton5.Location = New System.Drawing.Point(10, 20)
             Me.RadioButton5.Name = "RadioButton5"
-            Me.RadioButton5.Size = New System.Drawing.Size(260, 20)
+            Me.RadioButton5.Size = New System.Drawing.Size(230, 20)
             Me.RadioButton5.TabIndex = 65
             Me.RadioButton5.Text = "Boissons"
             Me.RadioButton5.UseVisualStyleBackColor = True
@@ -738,14 +738,14 @@ Namespace BasicConcepts
             '
             Me.ProgressBar2.Location = New System.Drawing.Point(10, 42)
             Me.ProgressBar2.Name = "ProgressBar2"
-            Me.ProgressBar2.Size = New System.Drawing.Size(260, 15)
+            Me.ProgressBar2.Size = New System.Drawing.Size(230, 15)
             Me.ProgressBar2.TabIndex = 66
             '
             'Label47
             '
             Me.Label47.Location = New System.Drawing.Point(10, 60)
             Me.Label47.Name = "Label47"
-            Me.Label47.Size = New System.Drawing.Size(260, 15)
+            Me.Label47.Size = New System.Drawing.Size(230, 15)
             Me.Label47.TabIndex = 67
             Me.Label47.Text = ""
             '
@@ -753,7 +753,7 @@ Namespace BasicConcepts
             '
             Me.RadioButton6.Location = New System.Drawing.Point(10, 85)
             Me.RadioButton6.Name = "RadioButton6"
-            Me.RadioButton6.Size = New System.Drawing.Size(260, 20)
+            Me.RadioButton6.Size = New System.Drawing.Size(230, 20)
             Me.RadioButton6.TabIndex = 68
             Me.RadioButton6.Text = "Sandwichs"
             Me.RadioButton6.UseVisualStyleBackColor = True
@@ -762,14 +762,14 @@ Namespace BasicConcepts
             '
             Me.ProgressBar3.Location = New System.Drawing.Point(10, 107)
             Me.ProgressBar3.Name = "ProgressBar3"
-            Me.ProgressBar3.Size = New System.Drawing.Size(260, 15)
+            Me.ProgressBar3.Size = New System.Drawing.Size(230, 15)
             Me.ProgressBar3.TabIndex = 69
             '
             'Label48
             '
             Me.Label48.Location = New System.Drawing.Point(10, 125)
             Me.Label48.Name = "Label48"
-            Me.Label48.Size = New System.Drawing.Size(260, 15)
+            Me.Label48.Size = New System.Drawing.Size(230, 15)
             Me.Label48.TabIndex = 70
             Me.Label48.Text = ""
             '
@@ -777,7 +777,7 @@ Namespace BasicConcepts
             '
             Me.RadioButton7.Location = New System.Drawing.Point(10, 150)
             Me.RadioButton7.Name = "RadioButton7"
-            Me.RadioButton7.Size = New System.Drawing.Size(260, 20)
+            Me.RadioButton7.Size = New System.Drawing.Size(230, 20)
             Me.RadioButton7.TabIndex = 71
             Me.RadioButton7.Text = "Repas"
             Me.RadioButton7.UseVisualStyleBackColor = True
@@ -786,14 +786,14 @@ Namespace BasicConcepts
             '
             Me.ProgressBar4.Location = New System.Drawing.Point(10, 172)
             Me.ProgressBar4.Name = "ProgressBar4"
-            Me.ProgressBar4.Size = New System.Drawing.Size(260, 15)
+            Me.ProgressBar4.Size = New System.Drawing.Size(230, 15)
             Me.ProgressBar4.TabIndex = 72
             '
             'Label49
             '
             Me.Label49.Location = New System.Drawing.Point(10, 190)
             Me.Label49.Name = "Label49"
-            Me.Label49.Size = New System.Drawing.Size(260, 15)
+            Me.Label49.Size = New System.Drawing.Size(230, 15)
             Me.Label49.TabIndex = 73
             Me.Label49.Text = ""
             '
@@ -801,7 +801,7 @@ Namespace BasicConcepts
             '
             Me.Label45.Location = New System.Drawing.Point(10, 215)
             Me.Label45.Name = "Label45"
-            Me.Label45.Size = New System.Drawing.Size(260, 28)
+            Me.Label45.Size = New System.Drawing.Size(230, 28)
             Me.Label45.TabIndex = 74
             Me.Label45.Text = " "
             '
@@ -809,7 +809,7 @@ Namespace BasicConcepts
             '
             Me.Label1.Location = New System.Drawing.Point(10, 245)
             Me.Label1.Name = "Label1"
-            Me.Label1.Size = New System.Drawing.Size(260, 28)
+            Me.Label1.Size = New System.Drawing.Size(230, 28)
             Me.Label1.TabIndex = 75
             Me.Label1.Text = " "
             '
@@ -817,7 +817,7 @@ Namespace BasicConcepts
             '
             Me.Label6.Location = New System.Drawing.Point(10, 275)
             Me.Label6.Name = "Label6"
-            Me.Label6.Size = New System.Drawing.Size(260, 28)
+            Me.Label6.Size = New System.Drawing.Size(230, 28)
             Me.Label6.TabIndex = 76
             Me.Label6.Text = " "
             '
@@ -825,7 +825,7 @@ Namespace BasicConcepts
             '
             Me.Label13.Location = New System.Drawing.Point(10, 305)
             Me.Label13.Name = "Label13"
-            Me.Label13.Size = New System.Drawing.Size(260, 28)
+            Me.Label13.Size = New System.Drawing.Size(230, 28)
             Me.Label13.TabIndex = 77
             Me.Label13.Text = " "
             '
@@ -833,7 +833,7 @@ Namespace BasicConcepts
             '
             Me.LabelTot.Location = New System.Drawing.Point(10, 335)
             Me.LabelTot.Name = "LabelTot"
-            Me.LabelTot.Size = New System.Drawing.Size(260, 112)
+            Me.LabelTot.Size = New System.Drawing.Size(230, 112)
             Me.LabelTot.TabIndex = 78
             Me.LabelTot.Text = ""
             '
@@ -841,7 +841,7 @@ Namespace BasicConcepts
             '
             Me.capGrid.Location = New System.Drawing.Point(5, 468)
             Me.capGrid.Name = "capGrid"
-            Me.capGrid.Size = New System.Drawing.Size(285, 15)
+            Me.capGrid.Size = New System.Drawing.Size(250, 15)
             Me.capGrid.TabIndex = 79
             Me.capGrid.Text = "Aéroports à moins de 5 NM"
             '
@@ -853,12 +853,12 @@ Namespace BasicConcepts
             Me.dataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
             Me.dataGridView2.Location = New System.Drawing.Point(5, 485)
             Me.dataGridView2.Name = "dataGridView2"
-            Me.dataGridView2.Size = New System.Drawing.Size(285, 120)
+            Me.dataGridView2.Size = New System.Drawing.Size(250, 120)
             Me.dataGridView2.TabIndex = 80
             '
             'capOACI
             '
-            Me.capOACI.Location = New System.Drawing.Point(300, 471)
+            Me.capOACI.Location = New System.Drawing.Point(265, 471)
             Me.capOACI.Name = "capOACI"
             Me.capOACI.Size = New System.Drawing.Size(130, 15)
             Me.capOACI.TabIndex = 81
@@ -867,14 +867,14 @@ Namespace BasicConcepts
             'OACI
             '
             Me.OACI.ReadOnly = True
-            Me.OACI.Location = New System.Drawing.Point(435, 468)
+            Me.OACI.Location = New System.Drawing.Point(400, 468)
             Me.OACI.Name = "OACI"
-            Me.OACI.Size = New System.Drawing.Size(150, 20)
+            Me.OACI.Size = New System.Drawing.Size(130, 20)
             Me.OACI.TabIndex = 82
             '
             'capBonus
             '
-            Me.capBonus.Location = New System.Drawing.Point(300, 498)
+            Me.capBonus.Location = New System.Drawing.Point(265, 498)
             Me.capBonus.Name = "capBonus"
             Me.capBonus.Size = New System.Drawing.Size(130, 15)
             Me.capBonus.TabIndex = 83
@@ -883,14 +883,14 @@ Namespace BasicConcepts
             'bon
             '
             Me.bon.ReadOnly = True
-            Me.bon.Location = New System.Drawing.Point(435, 495)
+            Me.bon.Location = New System.Drawing.Point(400, 495)
             Me.bon.Name = "bon"
-            Me.bon.Size = New System.Drawing.Size(150, 20)
+            Me.bon.Size = New System.Drawing.Size(130, 20)
             Me.bon.TabIndex = 84
             '
             'capMalus
             '
-            Me.capMalus.Location = New System.Drawing.Point(300, 525)
+            Me.capMalus.Location = New System.Drawing.Point(265, 525)
             Me.capMalus.Name = "capMalus"
             Me.capMalus.Size = New System.Drawing.Size(130, 15)
             Me.capMalus.TabIndex = 85
@@ -899,25 +899,25 @@ Namespace BasicConcepts
             'mal
             '
             Me.mal.ReadOnly = True
-            Me.mal.Location = New System.Drawing.Point(435, 522)
+            Me.mal.Location = New System.Drawing.Point(400, 522)
             Me.mal.Name = "mal"
-            Me.mal.Size = New System.Drawing.Size(150, 20)
+            Me.mal.Size = New System.Drawing.Size(130, 20)
             Me.mal.TabIndex = 86
             '
             'Button1
             '
-            Me.Button1.Location = New System.Drawing.Point(595, 468)
+            Me.Button1.Location = New System.Drawing.Point(540, 468)
             Me.Button1.Name = "Button1"
-            Me.Button1.Size = New System.Drawing.Size(130, 30)
+            Me.Button1.Size = New System.Drawing.Size(120, 30)
             Me.Button1.TabIndex = 87
             Me.Button1.Text = "Carnet de vol"
             Me.Button1.UseVisualStyleBackColor = True
             '
             'Button4
             '
-            Me.Button4.Location = New System.Drawing.Point(735, 468)
+            Me.Button4.Location = New System.Drawing.Point(665, 468)
             Me.Button4.Name = "Button4"
-            Me.Button4.Size = New System.Drawing.Size(130, 30)
+            Me.Button4.Size = New System.Drawing.Size(120, 30)
             Me.Button4.TabIndex = 88
             Me.Button4.Text = "Quitter"
             Me.Button4.UseVisualStyleBackColor = True
@@ -1011,7 +1011,7 @@ Namespace BasicConcepts
             Me.Controls.Add(Me.TextBoxtrain)
             Me.Controls.Add(Me.ListBox1)
             Me.Name = "BC003_ReadingOffsets"
-            Me.Size = New System.Drawing.Size(875, 615)
+            Me.Size = New System.Drawing.Size(790, 615)
             CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
             CType(Me.dataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
             Me.GroupBox3.ResumeLayout(False)
