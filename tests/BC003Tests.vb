@@ -20,17 +20,21 @@ Public Class BC003Tests
         Dim sounds As String = Path.Combine(Application.StartupPath, "Sound")
         Directory.CreateDirectory(sounds)
         For Each f In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Sound"))
-            If Not File.Exists(Path.Combine(sounds, Path.GetFileName(f))) Then File.Copy(f, Path.Combine(sounds, Path.GetFileName(f)))
+            File.Copy(f, Path.Combine(sounds, Path.GetFileName(f)), True)
         Next
         sim = New Sim(offsets)
         File.WriteAllLines(Path.Combine(sim.Folder, "airports.txt"), {"LFPG;Paris CDG;49.0097;2.5479", "LFPO;Paris Orly;48.7233;2.3794"})
         sim.Open("BasicConcepts", GetType(BC003_ReadingOffsets))
         sim.Connect()
-        Assert.True(Wait(Function() sim.Find(Of TextBox)("txtOnGround").Text <> ""))
+        Assert.True(Wait(Function() Find(Of TextBox)("txtOnGround").Text <> ""))
     End Sub
 
+    Private Function Find(Of T As Control)(ByVal name As String) As T
+        Return sim.Find(Of T)(name)
+    End Function
+
     ''' <summary>Changes offsets in the simulator's file ("address=value").</summary>
-    Private Shared Sub SetOffsets(ByVal sim As Sim, ByVal ParamArray lines() As String)
+    Private Sub SetOffsets(ByVal ParamArray lines() As String)
         Dim file As String = Path.Combine(sim.Folder, "offsets.txt")
         Dim all = IO.File.ReadAllLines(file).ToList()
         For Each l In lines
@@ -67,7 +71,7 @@ Public Class BC003Tests
     End Sub
 
     ''' <summary>Clicks a button and waits for the given number of answered dialogs.</summary>
-    Private Sub ClickAnswered(ByVal sim As Sim, ByVal name As String, ByVal ParamArray results() As DialogResult)
+    Private Sub ClickAnswered(ByVal name As String, ByVal ParamArray results() As DialogResult)
         Dim before As Integer = Said.Count
         Answers(results)
         sim.Click(name)
@@ -80,17 +84,17 @@ Public Class BC003Tests
     End Sub
 
     ''' <summary>New flight, then a filled flight plan from LFPG to LFPG, 1 minute, doors closed, GO.</summary>
-    Private Sub FlyFrom(ByVal sim As Sim)
+    Private Sub FlyFrom()
         sim.Click("newvol")
-        sim.Find(Of ComboBox)("Pilot").Text = "DUPONT"
-        sim.Find(Of TextBox)("NVol").Text = "AF123"
-        sim.Find(Of ComboBox)("Comb_AR").Text = "LFPG"
-        sim.Find(Of TextBox)("Clients").Text = "150"
-        sim.Find(Of ComboBox)("Comboheure").Text = "00"
-        sim.Find(Of ComboBox)("Combomin").Text = "01"
-        SetOffsets(sim, "3367=0")
-        Assert.True(Wait(Function() sim.Find(Of TextBox)("Texdoorstat").Text = "0"))
-        sim.Click("ButtonGO")
+        Find(Of ComboBox)("Pilot").Text = "DUPONT"
+        Find(Of TextBox)("NVol").Text = "AF123"
+        Find(Of ComboBox)("Comb_AR").Text = "LFPG"
+        Find(Of TextBox)("Clients").Text = "150"
+        Find(Of ComboBox)("Comboheure").Text = "00"
+        Find(Of ComboBox)("Combomin").Text = "01"
+        SetOffsets("3367=0")
+        Assert.True(Wait(Function() Find(Of TextBox)("Texdoorstat").Text = "0"))
+        Go()
     End Sub
 
     ''' <summary>
@@ -109,17 +113,22 @@ Public Class BC003Tests
         t.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' GO, with the clock's bar shown full: each tick that fills it sleeps a second, and under Mono
+    ''' Application.DoEvents then runs those ticks back to back until the bar is full.
+    ''' </summary>
+    Private Sub Go()
+        sim.Click("ButtonGO")
+        Find(Of ProgressBar)("ProgressBar1").Value = 100
+    End Sub
+
     <Fact>
     Public Sub TickShowsTheAircraftAndThePassengersMood()
         Start({"0366=1", "0BC8=32767", "0264=0", "02BC=15360", "02C8=1280", "3544=2000", "04CC=1", "3160=Airbus A320", "31F0=3"})
-        Assert.True(Wait(Function() sim.Find(Of TextBox)("txtAirspeed").Text = "120.00"))
-        Assert.Equal("984", sim.Find(Of TextBox)("txtVerticalSpeed").Text)
-        Assert.Equal("2000.00", sim.Find(Of TextBox)("altitudeText").Text)
-        Assert.Equal("Yes", sim.Find(Of TextBox)("txtOnGround").Text)
-        Assert.Equal("Yes", sim.Find(Of TextBox)("TexParkbrake").Text)
-        Assert.Equal("No", sim.Find(Of TextBox)("textPAUSEFS").Text)
-        Assert.Equal("Airbus A320", sim.Find(Of TextBox)("txtAircraftType").Text)
-        Assert.Equal("Les passagers sont anxieux à cause de la pluie battante", sim.Find(Of Label)("Label45").Text)
+        Assert.True(Wait(Function() Find(Of TextBox)("txtAirspeed").Text = "120.00"))
+        Assert.Equal({"984", "2000.00", "Yes", "Yes", "No", "Airbus A320"},
+                     {"txtVerticalSpeed", "altitudeText", "txtOnGround", "TexParkbrake", "textPAUSEFS", "txtAircraftType"}.Select(Function(n) Find(Of TextBox)(n).Text).ToArray())
+        Assert.Equal("Les passagers sont anxieux à cause de la pluie battante", Find(Of Label)("Label45").Text)
     End Sub
 
     <Fact>
@@ -127,84 +136,84 @@ Public Class BC003Tests
         Start({"6010=49.0097", "6018=2.5479", "0366=1", "0BC8=32767", "31F0=3", "3367=0"})
         For Each c In {({"3367=0", "Texdoorstat", "0", "portes"}), ({"3367=1|0366=0", "txtOnGround", "No", "au sol"}),
                        ({"0366=1|0BC8=0", "TexParkbrake", "No", "frein de Parking"})}
-            SetOffsets(sim, c(0).Split("|"c))
-            Assert.True(Wait(Function() sim.Find(Of TextBox)(c(1)).Text = c(2)))
-            ClickAnswered(sim, "newvol", DialogResult.OK)
+            SetOffsets(c(0).Split("|"c))
+            Assert.True(Wait(Function() Find(Of TextBox)(c(1)).Text = c(2)))
+            ClickAnswered("newvol", DialogResult.OK)
             Assert.Contains(c(3), Said.Last())
         Next
-        SetOffsets(sim, "0BC8=32767")
-        Assert.True(Wait(Function() sim.Find(Of TextBox)("TexParkbrake").Text = "Yes"))
+        SetOffsets("0BC8=32767")
+        Assert.True(Wait(Function() Find(Of TextBox)("TexParkbrake").Text = "Yes"))
         sim.Click("newvol")
         Dim codes = {"LFLL", "LFMN", "LFPB", "LFPG", "LFPO"}
-        Assert.Equal(codes, sim.Find(Of ComboBox)("Comb_DEP").Items.Cast(Of String)().ToArray())
-        Assert.Equal(codes, sim.Find(Of ComboBox)("Comb_AR").Items.Cast(Of String)().ToArray())
-        Assert.Equal({"DUPONT"}, sim.Find(Of ComboBox)("Pilot").Items.Cast(Of String)().ToArray())
-        Assert.Equal("LFPG", sim.Find(Of ComboBox)("Comb_DEP").Text)
-        Assert.Equal("LFPG", sim.Find(Of TextBox)("OACI").Text)
-        Assert.True(sim.Find(Of Button)("ButtonGO").Visible)
+        Assert.Equal(codes, Find(Of ComboBox)("Comb_DEP").Items.Cast(Of String)().ToArray())
+        Assert.Equal(codes, Find(Of ComboBox)("Comb_AR").Items.Cast(Of String)().ToArray())
+        Assert.Equal({"DUPONT"}, Find(Of ComboBox)("Pilot").Items.Cast(Of String)().ToArray())
+        Assert.Equal("LFPG", Find(Of ComboBox)("Comb_DEP").Text)
+        Assert.Equal("LFPG", Find(Of TextBox)("OACI").Text)
+        Assert.True(Find(Of Button)("ButtonGO").Visible)
     End Sub
 
     <Fact>
     Public Sub GoRefusesEachEmptyFieldThenStartsTheClockWhichPauses()
         Start(Parked)
         sim.Click("newvol")
-        sim.Find(Of ComboBox)("Comb_DEP").Text = ""
+        Find(Of ComboBox)("Comb_DEP").Text = ""
         For Each f In {({"Pilot", "DUPONT", "pilote"}), ({"NVol", "AF123", "numéro de VOL"}), ({"Comb_AR", "LFPO", "DESTINATION"}),
                        ({"Comb_DEP", "LFPG", "DEPART"}), ({"Clients", "150", "Nombre de passagers"}), ({"Comboheure", "00", "heures"}),
                        ({"Combomin", "01", "minutes"}), ({"", "", "portes doivent fermées"})}
-            ClickAnswered(sim, "ButtonGO", DialogResult.OK)
+            ClickAnswered("ButtonGO", DialogResult.OK)
             Assert.Contains(f(2), Said.Last())
-            If f(0) <> "" Then sim.Find(Of Control)(f(0)).Text = f(1)
+            If f(0) <> "" Then Find(Of Control)(f(0)).Text = f(1)
         Next
-        SetOffsets(sim, "3367=0")
-        Assert.True(Wait(Function() sim.Find(Of TextBox)("Texdoorstat").Text = "0"))
-        sim.Click("ButtonGO")
-        Assert.Equal("Vol en cours.....", sim.Find(Of Button)("ButtonGO").Text)
-        Assert.True(sim.Find(Of RadioButton)("RadioButton5").Enabled)
-        Dim elapsed = sim.Find(Of Label)("lblElapsed")
+        SetOffsets("3367=0")
+        Assert.True(Wait(Function() Find(Of TextBox)("Texdoorstat").Text = "0"))
+        Go()
+        Assert.Equal("Vol en cours.....", Find(Of Button)("ButtonGO").Text)
+        Assert.True(Find(Of RadioButton)("RadioButton5").Enabled)
+        Dim elapsed = Find(Of Label)("lblElapsed")
         Assert.True(Wait(Function() elapsed.Text >= "00:00:02"))
         ' Remaining time: planned minus elapsed
-        Assert.Equal(TimeSpan.FromMinutes(1), TimeSpan.Parse(elapsed.Text) + TimeSpan.Parse(sim.Find(Of TextBox)("TextBox3").Text))
+        Assert.Equal(TimeSpan.FromMinutes(1), TimeSpan.Parse(elapsed.Text) + TimeSpan.Parse(Find(Of TextBox)("TextBox3").Text))
         ' The simulator paused: the clock stops, and goes on once it runs again
-        SetOffsets(sim, "0264=1")
-        Assert.True(Wait(Function() sim.Find(Of Button)("stoppe").Text = "Resume"))
+        SetOffsets("0264=1")
+        Assert.True(Wait(Function() Find(Of Button)("stoppe").Text = "Resume"))
         Dim paused As String = elapsed.Text
         Wait(Function() False, 3)
         Assert.Equal(paused, elapsed.Text)
-        SetOffsets(sim, "0264=0")
-        Assert.True(Wait(Function() sim.Find(Of Button)("stoppe").Text = "Pause" And elapsed.Text > paused))
+        SetOffsets("0264=0")
+        Assert.True(Wait(Function() Find(Of Button)("stoppe").Text = "Pause" And elapsed.Text > paused))
     End Sub
 
     <Fact>
     Public Sub ServiceIsRefusedOnTheGroundAndFillsItsBarInTheAir()
         Start(Parked)
-        FlyFrom(sim)
-        sim.Find(Of RadioButton)("RadioButton6").Checked = True
-        Assert.True(Wait(Function() Not sim.Find(Of RadioButton)("RadioButton6").Checked))
-        SetOffsets(sim, "0366=0", "3544=11500")
-        Assert.True(Wait(Function() sim.Find(Of TextBox)("altitudeText").Text = "11500.00"))
-        sim.Find(Of RadioButton)("RadioButton5").Checked = True
-        Assert.True(Wait(Function() sim.Find(Of ProgressBar)("ProgressBar2").Value > 0))
-        Assert.Equal(0, sim.Find(Of ProgressBar)("ProgressBar3").Value)
-        Assert.Contains("% des passagers satisfaits des boissons", sim.Find(Of Label)("Label47").Text)
+        FlyFrom()
+        Find(Of RadioButton)("RadioButton6").Checked = True
+        Assert.True(Wait(Function() Not Find(Of RadioButton)("RadioButton6").Checked))
+        SetOffsets("0366=0", "3544=11500")
+        Assert.True(Wait(Function() Find(Of TextBox)("altitudeText").Text = "11500.00"))
+        Find(Of RadioButton)("RadioButton5").Checked = True
+        Assert.True(Wait(Function() Find(Of ProgressBar)("ProgressBar2").Value > 0))
+        Assert.Equal(0, Find(Of ProgressBar)("ProgressBar3").Value)
+        Assert.Contains("% des passagers satisfaits des boissons", Find(Of Label)("Label47").Text)
     End Sub
 
     <Fact>
     Public Sub EndScoresSavesTheFlightResetsTheScreenAndTheLogListsIt()
         Start(Parked)
-        FlyFrom(sim)
-        SetOffsets(sim, "0366=0")
-        Assert.True(Wait(Function() sim.Find(Of TextBox)("txtOnGround").Text = "No"))
-        ClickAnswered(sim, "Enreg", DialogResult.OK)
+        FlyFrom()
+        SetOffsets("0366=0")
+        Assert.True(Wait(Function() Find(Of TextBox)("txtOnGround").Text = "No"))
+        ClickAnswered("Enreg", DialogResult.OK)
         Assert.Contains("est en cours", Said.Last())
         ' Touchdown at -39/256 m/s: -30 ft/min
-        SetOffsets(sim, "0366=1", "02C8=-39")
-        Assert.True(Wait(Function() sim.Find(Of TextBox)("VSText").Text = "-30"))
+        SetOffsets("0366=1", "02C8=-39")
+        Assert.True(Wait(Function() Find(Of TextBox)("VSText").Text = "-30"))
         ' The three services done (a hundred of their slow ticks each)
         For Each bar In {"ProgressBar2", "ProgressBar3", "ProgressBar4"}
-            sim.Find(Of ProgressBar)(bar).Value = 100
+            Find(Of ProgressBar)(bar).Value = 100
         Next
-        ClickAnswered(sim, "Enreg", DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
+        ClickAnswered("Enreg", DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
         Assert.Contains("Vol enregistré", Said.Last())
 
         Dim log As New DBControl()
@@ -219,9 +228,9 @@ Public Class BC003Tests
         Assert.Contains("Excellent atterissage(+50)", CStr(row("Flight status")))
 
         ' A fresh screen, the only one shown
-        Assert.True(sim.Find(Of Button)("newvol").Visible And sim.Find(Of Button)("newvol").Enabled)
-        Assert.False(sim.Find(Of Button)("ButtonGO").Visible)
-        Assert.Equal("", sim.Find(Of ComboBox)("Pilot").Text)
+        Assert.True(Find(Of Button)("newvol").Visible And Find(Of Button)("newvol").Enabled)
+        Assert.False(Find(Of Button)("ButtonGO").Visible)
+        Assert.Equal("", Find(Of ComboBox)("Pilot").Text)
 
         sim.Click("Button1")
         Dim flightLog = Application.OpenForms.OfType(Of Form1)().Single()
@@ -233,17 +242,17 @@ Public Class BC003Tests
     <Fact>
     Public Sub CancelAsksThenResetsTheScreen()
         Start(Parked)
-        FlyFrom(sim)
-        ClickAnswered(sim, "ANNULVOL", DialogResult.No)
-        Assert.True(sim.Find(Of Button)("ANNULVOL").Visible)
-        ClickAnswered(sim, "ANNULVOL", DialogResult.Yes, DialogResult.OK)
+        FlyFrom()
+        ClickAnswered("ANNULVOL", DialogResult.No)
+        Assert.True(Find(Of Button)("ANNULVOL").Visible)
+        ClickAnswered("ANNULVOL", DialogResult.Yes, DialogResult.OK)
         Assert.Contains("Le vol est annulé!", Said.Last())
-        Assert.False(sim.Find(Of Button)("ANNULVOL").Visible)
-        Assert.True(sim.Find(Of Button)("newvol").Visible And sim.Find(Of Button)("newvol").Enabled)
-        Assert.False(sim.Find(Of ComboBox)("Comb_DEP").Enabled)
-        Dim elapsed = sim.Find(Of Label)("lblElapsed").Text
+        Assert.False(Find(Of Button)("ANNULVOL").Visible)
+        Assert.True(Find(Of Button)("newvol").Visible And Find(Of Button)("newvol").Enabled)
+        Assert.False(Find(Of ComboBox)("Comb_DEP").Enabled)
+        Dim elapsed = Find(Of Label)("lblElapsed").Text
         Wait(Function() False, 2)
-        Assert.Equal(elapsed, sim.Find(Of Label)("lblElapsed").Text)
+        Assert.Equal(elapsed, Find(Of Label)("lblElapsed").Text)
     End Sub
 
     <Fact>
@@ -251,26 +260,25 @@ Public Class BC003Tests
         Start(Parked)
         sim.Click("newvol")
         Dim key As New KeyPressEventArgs("a"c)
-        Raise(sim.Find(Of TextBox)("NVol"), "OnKeyPress", key)
+        Raise(Find(Of TextBox)("NVol"), "OnKeyPress", key)
         Assert.Equal("A"c, key.KeyChar)
         For Each k In {("a"c, True), ("7"c, False), (ChrW(8), False)}
             key = New KeyPressEventArgs(k.Item1)
-            Raise(sim.Find(Of TextBox)("Clients"), "OnKeyPress", key)
+            Raise(Find(Of TextBox)("Clients"), "OnKeyPress", key)
             Assert.Equal(k.Item2, key.Handled)
         Next
         For Each c In {({"Comb_AR", "XXXX", "Destination n'existe pas"}), ({"Comb_DEP", "ZZZZ", "départ n'existe pas"})}
-            sim.Find(Of ComboBox)(c(0)).Text = c(1)
+            Find(Of ComboBox)(c(0)).Text = c(1)
             Answers(DialogResult.OK)
-            Raise(sim.Find(Of ComboBox)(c(0)), "OnValidated", EventArgs.Empty)
+            Raise(Find(Of ComboBox)(c(0)), "OnValidated", EventArgs.Empty)
             Assert.Contains(c(2), Said.Last())
-            sim.Find(Of ComboBox)(c(0)).Text = "LFPO"
         Next
 
         Dim db As New DBControl()
         db.AddParam("@pilot", "MARTIN")
         db.ExecQuery("INSERT INTO PILOTE (PILOT) VALUES (@pilot)")
-        Raise(sim.Find(Of PictureBox)("PictureBox1"), "OnClick", EventArgs.Empty)
-        Assert.Equal({"DUPONT", "MARTIN"}, sim.Find(Of ComboBox)("Pilot").Items.Cast(Of String)().ToArray())
+        Raise(Find(Of PictureBox)("PictureBox1"), "OnClick", EventArgs.Empty)
+        Assert.Equal({"DUPONT", "MARTIN"}, Find(Of ComboBox)("Pilot").Items.Cast(Of String)().ToArray())
     End Sub
 
 End Class
