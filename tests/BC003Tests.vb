@@ -11,7 +11,6 @@ Public Class BC003Tests
     ''' <summary>An aircraft parked at LFPG: on the ground, parking brake set, no pushback, doors open.</summary>
     Private Shared ReadOnly Parked As String() = {"6010=49.0097", "6018=2.5479", "0366=1", "0BC8=32767", "31F0=3", "3367=1", "3500=A320"}
 
-    Private ReadOnly Said As New List(Of String)
     Private sim As Sim
 
     Private Sub Start(ByVal offsets() As String)
@@ -26,7 +25,7 @@ Public Class BC003Tests
         File.WriteAllLines(Path.Combine(sim.Folder, "airports.txt"), {"LFPG;Paris CDG;49.0097;2.5479", "LFPO;Paris Orly;48.7233;2.3794"})
         sim.Open("BasicConcepts", GetType(BC003_ReadingOffsets))
         sim.Connect()
-        Assert.True(Wait(Function() Find(Of TextBox)("txtOnGround").Text <> ""))
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("txtOnGround").Text <> "", 30))
     End Sub
 
     Private Function Find(Of T As Control)(ByVal name As String) As T
@@ -44,38 +43,12 @@ Public Class BC003Tests
         IO.File.WriteAllLines(file, all)
     End Sub
 
-    ''' <summary>Runs the message loop until the condition holds; the code's ticks sleep for seconds.</summary>
-    Private Shared Function Wait(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30) As Boolean
-        Dim limit = DateTime.Now.AddSeconds(seconds)
-        Do Until condition() OrElse DateTime.Now > limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-        Return condition()
-    End Function
-
-    ''' <summary>Answers the next dialogs in turn with the given results and keeps their texts in Said.</summary>
-    Private Sub Answers(ByVal ParamArray results() As DialogResult)
-        Dim left As New Queue(Of DialogResult)(results)
-        Dim t As New Timer() With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None)
-                               If dialog Is Nothing Then Return
-                               ' Mono's message box draws its text: it is kept in a field
-                               Dim text = dialog.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                               Said.Add(If(text Is Nothing, dialog.Text, CStr(text.GetValue(dialog))))
-                               dialog.DialogResult = left.Dequeue()
-                               If left.Count = 0 Then t.Stop()
-                           End Sub
-        t.Start()
-    End Sub
-
     ''' <summary>Clicks a button and waits for the given number of answered dialogs.</summary>
     Private Sub ClickAnswered(ByVal name As String, ByVal ParamArray results() As DialogResult)
-        Dim before As Integer = Said.Count
-        Answers(results)
+        Dim before As Integer = sim.Said.Count
+        sim.Answer(results)
         sim.Click(name)
-        Assert.True(Wait(Function() Said.Count = before + results.Length))
+        Assert.True(Sim.Until(Function() sim.Said.Count = before + results.Length, 30))
     End Sub
 
     ''' <summary>Raises a control's event as the user's input does (OnKeyPress, OnValidated, OnClick).</summary>
@@ -93,7 +66,7 @@ Public Class BC003Tests
         Find(Of ComboBox)("Comboheure").Text = "00"
         Find(Of ComboBox)("Combomin").Text = "01"
         SetOffsets("3367=0")
-        Assert.True(Wait(Function() Find(Of TextBox)("Texdoorstat").Text = "0"))
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("Texdoorstat").Text = "0", 30))
         Go()
     End Sub
 
@@ -125,7 +98,7 @@ Public Class BC003Tests
     <Fact>
     Public Sub TickShowsTheAircraftAndThePassengersMood()
         Start({"0366=1", "0BC8=32767", "0264=0", "02BC=15360", "02C8=1280", "3544=2000", "04CC=1", "3160=Airbus A320", "31F0=3"})
-        Assert.True(Wait(Function() Find(Of TextBox)("txtAirspeed").Text = "120.00"))
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("txtAirspeed").Text = "120.00", 30))
         Assert.Equal({"984", "2000.00", "Yes", "Yes", "No", "Airbus A320"},
                      {"txtVerticalSpeed", "altitudeText", "txtOnGround", "TexParkbrake", "textPAUSEFS", "txtAircraftType"}.Select(Function(n) Find(Of TextBox)(n).Text).ToArray())
         Assert.Equal("Les passagers sont anxieux à cause de la pluie battante", Find(Of Label)("Label45").Text)
@@ -137,12 +110,12 @@ Public Class BC003Tests
         For Each c In {({"3367=0", "Texdoorstat", "0", "portes"}), ({"3367=1|0366=0", "txtOnGround", "No", "au sol"}),
                        ({"0366=1|0BC8=0", "TexParkbrake", "No", "frein de Parking"})}
             SetOffsets(c(0).Split("|"c))
-            Assert.True(Wait(Function() Find(Of TextBox)(c(1)).Text = c(2)))
+            Assert.True(Sim.Until(Function() Find(Of TextBox)(c(1)).Text = c(2), 30))
             ClickAnswered("newvol", DialogResult.OK)
-            Assert.Contains(c(3), Said.Last())
+            Assert.Contains(c(3), sim.Said.Last())
         Next
         SetOffsets("0BC8=32767")
-        Assert.True(Wait(Function() Find(Of TextBox)("TexParkbrake").Text = "Yes"))
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("TexParkbrake").Text = "Yes", 30))
         sim.Click("newvol")
         Dim codes = {"LFLL", "LFMN", "LFPB", "LFPG", "LFPO"}
         Assert.Equal(codes, Find(Of ComboBox)("Comb_DEP").Items.Cast(Of String)().ToArray())
@@ -162,26 +135,26 @@ Public Class BC003Tests
                        ({"Comb_DEP", "LFPG", "DEPART"}), ({"Clients", "150", "Nombre de passagers"}), ({"Comboheure", "00", "heures"}),
                        ({"Combomin", "01", "minutes"}), ({"", "", "portes doivent fermées"})}
             ClickAnswered("ButtonGO", DialogResult.OK)
-            Assert.Contains(f(2), Said.Last())
+            Assert.Contains(f(2), sim.Said.Last())
             If f(0) <> "" Then Find(Of Control)(f(0)).Text = f(1)
         Next
         SetOffsets("3367=0")
-        Assert.True(Wait(Function() Find(Of TextBox)("Texdoorstat").Text = "0"))
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("Texdoorstat").Text = "0", 30))
         Go()
         Assert.Equal("Vol en cours.....", Find(Of Button)("ButtonGO").Text)
         Assert.True(Find(Of RadioButton)("RadioButton5").Enabled)
         Dim elapsed = Find(Of Label)("lblElapsed")
-        Assert.True(Wait(Function() elapsed.Text >= "00:00:02"))
+        Assert.True(Sim.Until(Function() elapsed.Text >= "00:00:02", 30))
         ' Remaining time: planned minus elapsed
         Assert.Equal(TimeSpan.FromMinutes(1), TimeSpan.Parse(elapsed.Text) + TimeSpan.Parse(Find(Of TextBox)("TextBox3").Text))
         ' The simulator paused: the clock stops, and goes on once it runs again
         SetOffsets("0264=1")
-        Assert.True(Wait(Function() Find(Of Button)("stoppe").Text = "Resume"))
+        Assert.True(Sim.Until(Function() Find(Of Button)("stoppe").Text = "Resume", 30))
         Dim paused As String = elapsed.Text
-        Wait(Function() False, 3)
+        Sim.Until(Function() False, 3)
         Assert.Equal(paused, elapsed.Text)
         SetOffsets("0264=0")
-        Assert.True(Wait(Function() Find(Of Button)("stoppe").Text = "Pause" And elapsed.Text > paused))
+        Assert.True(Sim.Until(Function() Find(Of Button)("stoppe").Text = "Pause" And elapsed.Text > paused, 30))
     End Sub
 
     <Fact>
@@ -189,11 +162,11 @@ Public Class BC003Tests
         Start(Parked)
         FlyFrom()
         Find(Of RadioButton)("RadioButton6").Checked = True
-        Assert.True(Wait(Function() Not Find(Of RadioButton)("RadioButton6").Checked))
+        Assert.True(Sim.Until(Function() Not Find(Of RadioButton)("RadioButton6").Checked, 30))
         SetOffsets("0366=0", "3544=11500")
-        Assert.True(Wait(Function() Find(Of TextBox)("altitudeText").Text = "11500.00"))
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("altitudeText").Text = "11500.00", 30))
         Find(Of RadioButton)("RadioButton5").Checked = True
-        Assert.True(Wait(Function() Find(Of ProgressBar)("ProgressBar2").Value > 0))
+        Assert.True(Sim.Until(Function() Find(Of ProgressBar)("ProgressBar2").Value > 0, 30))
         Assert.Equal(0, Find(Of ProgressBar)("ProgressBar3").Value)
         Assert.Contains("% des passagers satisfaits des boissons", Find(Of Label)("Label47").Text)
     End Sub
@@ -203,18 +176,18 @@ Public Class BC003Tests
         Start(Parked)
         FlyFrom()
         SetOffsets("0366=0")
-        Assert.True(Wait(Function() Find(Of TextBox)("txtOnGround").Text = "No"))
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("txtOnGround").Text = "No", 30))
         ClickAnswered("Enreg", DialogResult.OK)
-        Assert.Contains("est en cours", Said.Last())
+        Assert.Contains("est en cours", sim.Said.Last())
         ' Touchdown at -39/256 m/s: -30 ft/min
         SetOffsets("0366=1", "02C8=-39")
-        Assert.True(Wait(Function() Find(Of TextBox)("VSText").Text = "-30"))
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("VSText").Text = "-30", 30))
         ' The three services done (a hundred of their slow ticks each)
         For Each bar In {"ProgressBar2", "ProgressBar3", "ProgressBar4"}
             Find(Of ProgressBar)(bar).Value = 100
         Next
         ClickAnswered("Enreg", DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
-        Assert.Contains("Vol enregistré", Said.Last())
+        Assert.Contains("Vol enregistré", sim.Said.Last())
 
         Dim log As New DBControl()
         log.ExecQuery("SELECT * FROM Vols")
@@ -246,12 +219,12 @@ Public Class BC003Tests
         ClickAnswered("ANNULVOL", DialogResult.No)
         Assert.True(Find(Of Button)("ANNULVOL").Visible)
         ClickAnswered("ANNULVOL", DialogResult.Yes, DialogResult.OK)
-        Assert.Contains("Le vol est annulé!", Said.Last())
+        Assert.Contains("Le vol est annulé!", sim.Said.Last())
         Assert.False(Find(Of Button)("ANNULVOL").Visible)
         Assert.True(Find(Of Button)("newvol").Visible And Find(Of Button)("newvol").Enabled)
         Assert.False(Find(Of ComboBox)("Comb_DEP").Enabled)
         Dim elapsed = Find(Of Label)("lblElapsed").Text
-        Wait(Function() False, 2)
+        Sim.Until(Function() False, 2)
         Assert.Equal(elapsed, Find(Of Label)("lblElapsed").Text)
     End Sub
 
@@ -269,9 +242,9 @@ Public Class BC003Tests
         Next
         For Each c In {({"Comb_AR", "XXXX", "Destination n'existe pas"}), ({"Comb_DEP", "ZZZZ", "départ n'existe pas"})}
             Find(Of ComboBox)(c(0)).Text = c(1)
-            Answers(DialogResult.OK)
+            sim.Answer(DialogResult.OK)
             Raise(Find(Of ComboBox)(c(0)), "OnValidated", EventArgs.Empty)
-            Assert.Contains(c(2), Said.Last())
+            Assert.Contains(c(2), sim.Said.Last())
         Next
 
         Dim db As New DBControl()

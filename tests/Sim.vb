@@ -47,9 +47,9 @@ Public Class Sim
         Return If(line Is Nothing, Nothing, line.Substring(address.Length + 1))
     End Function
 
-    ''' <summary>Runs the message loop (timers included) until the condition holds, for at most 5 s.</summary>
-    Public Shared Function Until(ByVal condition As Func(Of Boolean)) As Boolean
-        Dim limit = DateTime.Now.AddSeconds(5)
+    ''' <summary>Runs the message loop (timers included) until the condition holds, for at most the given seconds (5).</summary>
+    Public Shared Function Until(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 5) As Boolean
+        Dim limit = DateTime.Now.AddSeconds(seconds)
         Do Until condition() OrElse DateTime.Now > limit
             Application.DoEvents()
             Threading.Thread.Sleep(10)
@@ -57,21 +57,24 @@ Public Class Sim
         Return condition()
     End Function
 
+    ''' <summary>The texts of the dialogs answered so far, in turn.</summary>
+    Public ReadOnly Said As New List(Of String)
+
     ''' <summary>
-    ''' Answers the next dialog the code opens: a timer started before the click finds the open
-    ''' dialog, keeps its text in DialogText and closes it with the given result.
+    ''' Answers the next dialogs the code opens in turn with the given results: a timer started before
+    ''' the click finds each open dialog, keeps its text in Said and closes it.
     ''' </summary>
-    Public DialogText As String
-    Public Sub Answer(ByVal result As DialogResult)
+    Public Sub Answer(ByVal ParamArray results() As DialogResult)
+        Dim left As New Queue(Of DialogResult)(results)
         Dim t As New Timer() With {.Interval = 50}
         AddHandler t.Tick, Sub()
-                               Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                               Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.DialogResult = DialogResult.None)
                                If dialog Is Nothing Then Return
-                               t.Stop()
-                               ' Mono draws a message box's text itself and keeps it in a field of the dialog
-                               DialogText = String.Join(" ", dialog.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-                                                          Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) f.GetValue(dialog)))
-                               dialog.DialogResult = result
+                               ' Mono's message box draws its text itself and keeps it in a field
+                               Dim text = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                               Said.Add(If(text Is Nothing, dialog.Text, CStr(text.GetValue(dialog))))
+                               dialog.DialogResult = left.Dequeue()
+                               If left.Count = 0 Then t.Stop()
                            End Sub
         t.Start()
     End Sub

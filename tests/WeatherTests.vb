@@ -34,7 +34,7 @@ Public Class WeatherTests
             sim.Find(Of TextBox)("txtICAO").Text = "EGLL"
             sim.Answer(DialogResult.OK)
             sim.Click("btnGetWeatherAtAirport")
-            Assert.Contains("EGLL", sim.DialogText)
+            Assert.Contains("EGLL", sim.Said.Last())
             Assert.Equal("7kts @ 220|No data|1000mb (29.53 inHg)|9km (5NM)", shown())
         End Using
     End Sub
@@ -87,7 +87,7 @@ Public Class WeatherTests
             icao.Text = "EGLL"
             sim.Answer(DialogResult.OK)
             sim.Click("btnAddRain")
-            Assert.Contains("EGLL", sim.DialogText)
+            Assert.Contains("EGLL", sim.Said.Last())
         End Using
     End Sub
 
