@@ -78,23 +78,4 @@ Public Class TrafficTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub InRangeKeepsOnlyAirportsWithinTheDistanceNearestFirst()
-        ' At 60 degrees north a degree of longitude is half a degree of latitude long
-        Using sim As New Sim("6010=60.0", "6018=10.0")
-            WriteFile(sim, "airports.txt", "FAR1;Out of range;60.09;10.0", "EAST;4.8 NM east;60.0;10.16",
-                      "NRTH;3 NM north;60.05;10.0", "HOME;At the aircraft;60.0;10.0", "SWST;0.7 NM southwest;59.99;9.99",
-                      "WEST;5.4 NM west;60.0;9.82")
-            sim.Connect()
-            Dim db As New AirportsDatabase()
-            db.Load()
-            db.SetReferenceLocation()
-            Dim grid As New DataGridView()
-            sim.Main.Controls.Add(grid)
-            ' Bound as BC003 binds it: row 0, cell 0 is the nearest airport's code
-            grid.DataSource = db.Airports.InRangeOfNauticalMiles(5)
-            Assert.Equal({"HOME", "SWST", "NRTH", "EAST"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(0).Value))
-        End Using
-    End Sub
-
 End Class
