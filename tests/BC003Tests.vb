@@ -97,11 +97,20 @@ Public Class BC003Tests
 
     <Fact>
     Public Sub TickShowsTheAircraftAndThePassengersMood()
-        Start({"0366=1", "0BC8=32767", "0264=0", "02BC=15360", "02C8=1280", "3544=2000", "04CC=1", "3160=Airbus A320", "31F0=3"})
+        Start({"0366=1", "0BC8=32767", "0264=0", "02BC=15360", "02C8=1280", "3544=2000", "04CC=1", "3160=Airbus A320", "31F0=3", "0EFC=216"})
         Assert.True(Sim.Until(Function() Find(Of TextBox)("txtAirspeed").Text = "120.00", 30))
         Assert.Equal({"984", "2000.00", "Yes", "Yes", "No", "Airbus A320"},
                      {"txtVerticalSpeed", "altitudeText", "txtOnGround", "TexParkbrake", "textPAUSEFS", "txtAircraftType"}.Select(Function(n) Find(Of TextBox)(n).Text).ToArray())
         Assert.Equal("Les passagers sont anxieux à cause de la pluie battante", Find(Of Label)("Label45").Text)
+        ' Turbulence on the ground troubles no one
+        Assert.Equal(" ", Find(Of Label)("Label13").Text)
+        ' Pushback with the brake off: the boarding announcement and its 30-second wait come once, not each tick
+        SetOffsets("0BC8=0", "31F0=0")
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("textpush").Text = "Yes", 60))
+        Dim started = Date.Now
+        SetOffsets("02BC=0")
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("txtAirspeed").Text = "0.00", 60))
+        Assert.True(Date.Now - started < TimeSpan.FromSeconds(10))
     End Sub
 
     <Fact>
@@ -129,11 +138,18 @@ Public Class BC003Tests
     <Fact>
     Public Sub GoRefusesEachEmptyFieldThenStartsTheClockWhichPauses()
         Start(Parked)
+        ' The simulator paused and run again before any flight leaves the clock alone
+        For Each p In {"1", "0"}
+            SetOffsets("0264=" & p)
+            Assert.True(Sim.Until(Function() Find(Of TextBox)("textPAUSEFS").Text = If(p = "1", "Yes", "No"), 30))
+        Next
+        Sim.Until(Function() False, 2)
+        Assert.Equal("00:00:00", Find(Of Label)("lblElapsed").Text)
         sim.Click("newvol")
         Find(Of ComboBox)("Comb_DEP").Text = ""
         For Each f In {({"Pilot", "DUPONT", "pilote"}), ({"NVol", "AF123", "numéro de VOL"}), ({"Comb_AR", "LFPO", "DESTINATION"}),
                        ({"Comb_DEP", "LFPG", "DEPART"}), ({"Clients", "150", "Nombre de passagers"}), ({"Comboheure", "00", "heures"}),
-                       ({"Combomin", "01", "minutes"}), ({"", "", "portes doivent fermées"})}
+                       ({"Combomin", "90", "minutes"}), ({"Combomin", "01", "durée de vol valide"}), ({"", "", "portes doivent fermées"})}
             ClickAnswered("ButtonGO", DialogResult.OK)
             Assert.Contains(f(2), sim.Said.Last())
             If f(0) <> "" Then Find(Of Control)(f(0)).Text = f(1)
@@ -151,10 +167,18 @@ Public Class BC003Tests
         SetOffsets("0264=1")
         Assert.True(Sim.Until(Function() Find(Of Button)("stoppe").Text = "Resume", 30))
         Dim paused As String = elapsed.Text
-        Sim.Until(Function() False, 3)
+        Sim.Until(Function() False, 8)
         Assert.Equal(paused, elapsed.Text)
         SetOffsets("0264=0")
         Assert.True(Sim.Until(Function() Find(Of Button)("stoppe").Text = "Pause" And elapsed.Text > paused, 30))
+        Assert.True(TimeSpan.Parse(elapsed.Text) - TimeSpan.Parse(paused) <= TimeSpan.FromSeconds(3))
+        ' A new flight's clock counts none of the last one's pauses
+        ClickAnswered("ANNULVOL", DialogResult.Yes, DialogResult.OK)
+        SetOffsets("3367=1")
+        Assert.True(Sim.Until(Function() Find(Of TextBox)("Texdoorstat").Text = "1", 30))
+        FlyFrom()
+        Assert.True(Sim.Until(Function() Find(Of Label)("lblElapsed").Text <> "00:00:00", 30))
+        Assert.Matches("^00:00:0[0-9]$", Find(Of Label)("lblElapsed").Text)
     End Sub
 
     <Fact>

@@ -127,7 +127,7 @@ Partial Public Class BC003_ReadingOffsets
 
             ''''''Turbulences''''''
 
-            If Texturbulence.Text = (216) Or Texturbulence.Text = (252) Or Texturbulence.Text = (144) And txtOnGround.Text = "No" Then
+            If (Texturbulence.Text = (216) Or Texturbulence.Text = (252) Or Texturbulence.Text = (144)) And txtOnGround.Text = "No" Then
 
 
                 ' Label13 being " " serves as a once-per-episode flag. The turbulence announcement
@@ -231,9 +231,9 @@ Partial Public Class BC003_ReadingOffsets
 
             End If
 
-            ' Texttem stays "11" until pushback reads "No". While it is "11", every tick plays
-            ' aboard.wav and blocks for 30 seconds.
-            If textpush.Text = "Yes" And isOnTheGround = "Yes" And isParkbrakeSet = "No" Then
+            ' Texttem is "11" from the pushback until aboard.wav has played once, then "12" until
+            ' pushback reads "No".
+            If textpush.Text = "Yes" And isOnTheGround = "Yes" And isParkbrakeSet = "No" And Texttem.Text <> "12" Then
 
                 Texttem.Text = "11"
 
@@ -255,6 +255,7 @@ Partial Public Class BC003_ReadingOffsets
 
 
                 Next
+                Texttem.Text = "12"
 
             End If
 
@@ -325,11 +326,11 @@ Partial Public Class BC003_ReadingOffsets
             TexModelatc.Text = atcmodel.Value
 
 
-            ' This runs on every paused tick. The resume branch below reacts only once the button
-            ' text has become "Resume".
+            ' The running flight clock pauses on the first paused tick, so the button text becomes
+            ' "Resume" for the resume branch below; the services stop on every paused tick.
             If ispaused = "Yes" Then
 
-                stoppe_Click(sender, e)
+                If Timer1.Enabled Then stoppe_Click(sender, e)
                 Timer4.Stop()
                 Timer3.Stop()
                 Timer2.Stop()
@@ -359,7 +360,7 @@ Partial Public Class BC003_ReadingOffsets
 
                 Else
 
-                    Timer4.Stop()
+                    Timer3.Stop()
 
                 End If
 
@@ -419,7 +420,7 @@ Partial Public Class BC003_ReadingOffsets
 
             ElseIf altitudeText.Text > 490 And altitudeText.Text < 500 And txtVerticalSpeed.Text < 0 Then
 
-
+                Snds.Play("-500")
                 System.Threading.Thread.Sleep(5000)
 
             ElseIf altitudeText.Text > 990 And altitudeText.Text < 1000 And txtVerticalSpeed.Text < 0 Then
@@ -738,7 +739,7 @@ Partial Public Class BC003_ReadingOffsets
             For f = 1 To 1
 
                 System.Threading.Thread.Sleep(5000)
-                Snds.Play("cpl_fl180b")
+                Snds.Play("cpl_fl180a")
 
             Next
 

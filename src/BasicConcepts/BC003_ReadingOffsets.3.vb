@@ -259,8 +259,9 @@ Partial Public Class BC003_ReadingOffsets
         btnStart.Enabled = False
         stoppe.Enabled = True
         ' StartTime must be set before the timer starts so the first tick has a base to subtract
-        ' from.
+        ' from, and the pauses of an earlier flight must not count in this one.
         StartTime = Date.Now()
+        TotalTimePaused = TimeSpan.Zero
         Timer1.Start()
 
     End Sub
@@ -368,6 +369,8 @@ Partial Public Class BC003_ReadingOffsets
             MsgBox("Merci de compléter les heures pour la durée du vol")
         ElseIf Combomin.Text = "" Then
             MsgBox("Merci de compléter les minutes pour la durée du vol")
+        ElseIf Not TimeSpan.TryParse(duration.Text, New TimeSpan) Then
+            MsgBox("Merci de renseigner une durée de vol valide (h : min)")
         ElseIf doorstat.Value = 1 Then
             MsgBox("les portes doivent fermées avant de débuter un vol" & vbNewLine & "(Shift-E)")
         Else
@@ -496,6 +499,7 @@ Partial Public Class BC003_ReadingOffsets
         Snds.AddSound("cpl_fl100b", Application.StartupPath + "\Sound\cpl_fl100b.wav")
         Snds.AddSound("cpl_60kts", Application.StartupPath + "\Sound\cpl_60kts.wav")
         Snds.AddSound("cpl_80kts", Application.StartupPath + "\Sound\cpl_80kts.wav")
+        Snds.AddSound("cpl_fl180a", Application.StartupPath + "\Sound\cpl_fl180a.wav")
         Snds.AddSound("cpl_fl180b", Application.StartupPath + "\Sound\cpl_fl180b.wav")
         Snds.AddSound("cpl_geardown", Application.StartupPath + "\Sound\cpl_geardown.wav")
         Snds.AddSound("cpl_gearup", Application.StartupPath + "\Sound\cpl_gearup.wav")

@@ -68,14 +68,14 @@ Partial Public Class BC003_ReadingOffsets
                             Dim Duron = Integer.TryParse(-100, differencen)
                             mal.Text = difference + differencen
 
-                        ElseIf dif < TimeSpan.Parse("-00:10:00") And dif > TimeSpan.Parse("-00:20:00") Then
+                        ElseIf dif < TimeSpan.Parse("-00:10:00") And dif >= TimeSpan.Parse("-00:20:00") Then
                             Variabledurée = "Retard conséquent(-50)"
                             Dim Durel = Integer.TryParse(mal.Text, difference)
 
                             Dim Durol = Integer.TryParse(-50, differencen)
                             mal.Text = difference + differencen
 
-                        ElseIf dif < TimeSpan.Parse("-00:01:00") And dif > TimeSpan.Parse("-00:10:00") Then
+                        ElseIf dif < TimeSpan.Parse("00:00:00") And dif >= TimeSpan.Parse("-00:10:00") Then
                             Variabledurée = "Vol arrivé à l'heure(+100)"
                             Dim Durd = Integer.TryParse(bon.Text, difference)
                             Dim Dure = Integer.TryParse(100, differencen)
@@ -87,13 +87,13 @@ Partial Public Class BC003_ReadingOffsets
                             Dim Dure = Integer.TryParse(100, differencen)
                             bon.Text = difference + differencen
 
-                        ElseIf dif > TimeSpan.Parse("00:10:00") And dif < TimeSpan.Parse("00:35:00") Then
+                        ElseIf dif >= TimeSpan.Parse("00:10:00") And dif < TimeSpan.Parse("00:35:00") Then
                             Variabledurée = "Arrivé en avance(+10)"
                             Dim Dure = Integer.TryParse(bon.Text, difference)
                             Dim Duron = Integer.TryParse(10, differencen)
                             bon.Text = difference + differencen
 
-                        ElseIf dif > TimeSpan.Parse("00:36:00") Then
+                        ElseIf dif >= TimeSpan.Parse("00:35:00") Then
                             Variabledurée = "Arrivé trop en avance(+0)"
                             Dim Dure = Integer.TryParse(bon.Text, difference)
                             Dim Duron = Integer.TryParse(0, differencen)
