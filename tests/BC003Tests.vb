@@ -22,7 +22,7 @@ Public Class BC003Tests
             File.Copy(f, Path.Combine(sounds, Path.GetFileName(f)), True)
         Next
         sim = New Sim(offsets)
-        File.WriteAllLines(Path.Combine(sim.Folder, "airports.txt"), {"LFPG;Paris CDG;49.0097;2.5479", "LFPO;Paris Orly;48.7233;2.3794"})
+        sim.WriteFile("airports.txt", "LFPG;Paris CDG;49.0097;2.5479", "LFPO;Paris Orly;48.7233;2.3794")
         sim.Open("BasicConcepts", GetType(BC003_ReadingOffsets))
         sim.Connect()
         Assert.True(Sim.Until(Function() Find(Of TextBox)("txtOnGround").Text <> "", 30))

@@ -4,7 +4,7 @@ Public Class PayloadTests
 
     ''' <summary>Opens PS002 against a folder whose payload.txt holds the given lines, connects and reads.</summary>
     Private Shared Function Start(ByVal sim As Sim, ParamArray payload() As String) As ListView
-        File.WriteAllLines(Path.Combine(sim.Folder, "payload.txt"), payload)
+        sim.WriteFile("payload.txt", payload)
         sim.Open("PayloadFuelServices", GetType(PS002_PayloadStations))
         sim.Connect()
         sim.Click("btnReadPayloadStations")
@@ -30,7 +30,7 @@ Public Class PayloadTests
             Assert.True(sim.Find(Of Button)("btnWritePayloadStations").Enabled)
 
             ' A station changed in the simulator shows at the next read
-            File.WriteAllLines(Path.Combine(sim.Folder, "payload.txt"), {"Pilot=250", "Cabin=2400", "Cargo=0"})
+            sim.WriteFile("payload.txt", "Pilot=250", "Cabin=2400", "Cargo=0")
             sim.Click("btnReadPayloadStations")
             Assert.Equal({"Pilot: 7.77 slug", "Cabin: 74.59 slug", "Cargo: 0.00 slug"}, Rows(lv))
         End Using

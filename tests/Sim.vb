@@ -11,9 +11,14 @@ Public Class Sim
     ''' <summary>Makes the folder with the given offsets ("address=value" lines) and points the stand-in at it.</summary>
     Public Sub New(ParamArray offsets() As String)
         Directory.CreateDirectory(Folder)
-        File.WriteAllLines(Path.Combine(Folder, "offsets.txt"), offsets)
+        WriteFile("offsets.txt", offsets)
         Environment.SetEnvironmentVariable("FSUIPC_SIM", Folder)
         Main.Show()
+    End Sub
+
+    ''' <summary>Writes one of the stand-in's files in the folder, a line each.</summary>
+    Public Sub WriteFile(ByVal name As String, ParamArray lines() As String)
+        File.WriteAllLines(Path.Combine(Folder, name), lines)
     End Sub
 
     Public Function Find(Of T As Control)(ByVal name As String) As T

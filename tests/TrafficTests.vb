@@ -4,10 +4,6 @@ Imports FSUIPCExampleCode_VB.TrafficServices
 
 Public Class TrafficTests
 
-    Private Shared Sub WriteFile(ByVal sim As Sim, ByVal name As String, ParamArray lines() As String)
-        File.WriteAllLines(Path.Combine(sim.Folder, name), lines)
-    End Sub
-
     ''' <summary>The airports database is kept for the whole run of the program; a test starts as a new run does.</summary>
     Private Shared Sub NewProgramRun()
         GetType(FSUIPCConnection).GetField("_AirportsDatabase", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).SetValue(Nothing, New AirportsDatabase())
@@ -17,9 +13,9 @@ Public Class TrafficTests
     Public Sub DB005LoadsTheAirportsAndListsTheDeparturesOfATypedCode()
         NewProgramRun()
         Using sim As New Sim()
-            WriteFile(sim, "traffic.txt", "AFR1;TaxiingOut;LFPG;LFMN;LFMN Nice, runway 04R;Gate F22",
-                      "AFR2;Cruising;LFPO;LFMN;LFMN Nice, runway 04L;Gate W4",
-                      "AFR3;Parked;LFPG;LFLL;LFLL Lyon, runway 35R;Gate E34")
+            sim.WriteFile("traffic.txt", "AFR1;TaxiingOut;LFPG;LFMN;LFMN Nice, runway 04R;Gate F22",
+                          "AFR2;Cruising;LFPO;LFMN;LFMN Nice, runway 04L;Gate W4",
+                          "AFR3;Parked;LFPG;LFLL;LFLL Lyon, runway 35R;Gate E34")
             sim.Open("AirportDatabase", GetType(DB005_IntegrationWithAITraffic))
             sim.Connect()
             Dim status = sim.Find(Of TextBox)("txtDBLoaded")
@@ -31,8 +27,8 @@ Public Class TrafficTests
             Assert.Equal("Database Not Loaded", status.Text)
             Assert.False(update.Enabled)
 
-            WriteFile(sim, "airports.txt", "# ICAO;name;latitude;longitude", "LFPG;Paris Charles de Gaulle;49.0097;2.5479",
-                      "LFPO;Paris Orly;48.7233;2.3794", "LFMN;Nice;43.6584;7.2159")
+            sim.WriteFile("airports.txt", "# ICAO;name;latitude;longitude", "LFPG;Paris Charles de Gaulle;49.0097;2.5479",
+                          "LFPO;Paris Orly;48.7233;2.3794", "LFMN;Nice;43.6584;7.2159")
             sim.Click("btnLoad")
             Assert.Equal("Database Loaded (3 Airports)", status.Text)
             Assert.True(update.Enabled)
@@ -45,7 +41,7 @@ Public Class TrafficTests
             Assert.Equal({"AFR1|TaxiingOut|LFMN Nice, runway 04R|Gate F22", "AFR3|Parked|LFLL Lyon, runway 35R|Gate E34"}, rows())
 
             ' An unknown code leaves the rows as they were, though the traffic has changed
-            WriteFile(sim, "traffic.txt", "AFR3;Parked;LFPG;LFLL;LFLL Lyon, runway 35R;Gate E34")
+            sim.WriteFile("traffic.txt", "AFR3;Parked;LFPG;LFLL;LFLL Lyon, runway 35R;Gate E34")
             sim.Find(Of TextBox)("txtICAO").Text = "ZZZZ"
             sim.Click("btnUpdateAITraffic")
             Assert.Equal({"AFR1|TaxiingOut|LFMN Nice, runway 04R|Gate F22", "AFR3|Parked|LFLL Lyon, runway 35R|Gate E34"}, rows())
@@ -55,9 +51,9 @@ Public Class TrafficTests
     <Fact>
     Public Sub AI001ListsEveryPlaneAndShowsTheSelectedOne()
         Using sim As New Sim()
-            WriteFile(sim, "traffic.txt", "# ATC identifier;state;departure;arrival;arrival airport info;gate info",
-                      "AFR1;TaxiingOut;LFPG;LFMN;LFMN Nice, runway 04R;Gate F22",
-                      "EZY2;approaching;LFMN;LFPO;LFPO Orly, runway 06;Gate D12")
+            sim.WriteFile("traffic.txt", "# ATC identifier;state;departure;arrival;arrival airport info;gate info",
+                          "AFR1;TaxiingOut;LFPG;LFMN;LFMN Nice, runway 04R;Gate F22",
+                          "EZY2;approaching;LFMN;LFPO;LFPO Orly, runway 06;Gate D12")
             sim.Open("TrafficServices", GetType(AI001_GettingAITraffic))
             Assert.False(sim.Find(Of Button)("btnGetAITraffic").Enabled)
             sim.Connect()
@@ -72,7 +68,7 @@ Public Class TrafficTests
             Assert.Equal("Gate D12", shown.GateInfo)
 
             ' The traffic changes in the simulator; the button shows it, each plane once
-            WriteFile(sim, "traffic.txt", "EZY2;Landing;LFMN;LFPO;LFPO Orly, runway 06;Gate D12")
+            sim.WriteFile("traffic.txt", "EZY2;Landing;LFMN;LFPO;LFPO Orly, runway 06;Gate D12")
             sim.Click("btnGetAITraffic")
             Assert.Equal({"EZY2|Landing|LFMN|LFPO"}, items())
         End Using

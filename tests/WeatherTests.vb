@@ -6,7 +6,7 @@ Public Class WeatherTests
     ''' <summary>A stand-in folder whose weather file holds the given lines.</summary>
     Private Shared Function WithWeather(ParamArray weather() As String) As Sim
         Dim sim As New Sim()
-        File.WriteAllLines(Path.Combine(sim.Folder, "weather.txt"), weather)
+        sim.WriteFile("weather.txt", weather)
         Return sim
     End Function
 
