@@ -1,4 +1,3 @@
-Imports System.Runtime.CompilerServices
 Namespace BasicConcepts
 Partial Public Class BC003_ReadingOffsets
     Inherits ctlExample
@@ -18,13 +17,13 @@ Partial Public Class BC003_ReadingOffsets
                 MsgBox("Le vol: " + NVol.Text + "est en cours: Si vous voulez quittez , merci d'annuler le vol")
             Else
 
-                Dim response As String
-                response = CInt(MsgBox("Voulez vous Terminer le vol?" + vbCrLf + _
+                Dim response As MsgBoxResult
+                response = MsgBox("Voulez vous Terminer le vol?" + vbCrLf + _
                                        "Et passer aux résultats!", MsgBoxStyle.YesNo, _
-                                       "Confirmation Dialog Box"))
+                                       "Confirmation Dialog Box")
 
-                ' 6 is the value of MsgBoxResult.Yes. Any other answer leaves the flight running.
-                If response = 6 Then
+                ' Any other answer than Yes leaves the flight running.
+                If response = MsgBoxResult.Yes Then
                     ' Any exception in the scoring steps below is caught and discarded. The save
                     ' prompt still follows, with whatever scores were reached.
                     Try
@@ -61,42 +60,40 @@ Partial Public Class BC003_ReadingOffsets
                         ' threshold, because each band's edges are set separately.
                         If dif < TimeSpan.Parse("-00:20:00") Then
                             Variabledurée = "Trop de retard! Certains passagers ont raté leur correspondance(-100)"
-                            ' With late binding, the literal -100 is converted to the string
-                            ' "-100" and parsed back. mal collects the negative points and bon the
-                            ' positive ones.
-                            Dim Dure = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(-100, differencen)
+                            ' mal collects the negative points and bon the positive ones.
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = -100
                             mal.Text = difference + differencen
 
                         ElseIf dif < TimeSpan.Parse("-00:10:00") And dif >= TimeSpan.Parse("-00:20:00") Then
                             Variabledurée = "Retard conséquent(-50)"
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
+                            Integer.TryParse(mal.Text, difference)
 
-                            Dim Durol = Integer.TryParse(-50, differencen)
+                            differencen = -50
                             mal.Text = difference + differencen
 
                         ElseIf dif < TimeSpan.Parse("00:00:00") And dif >= TimeSpan.Parse("-00:10:00") Then
                             Variabledurée = "Vol arrivé à l'heure(+100)"
-                            Dim Durd = Integer.TryParse(bon.Text, difference)
-                            Dim Dure = Integer.TryParse(100, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 100
                             bon.Text = difference + differencen
 
                         ElseIf dif >= TimeSpan.Parse("00:00:00") And dif < TimeSpan.Parse("00:10:00") Then
                             Variabledurée = "Vol arrivé à l'heure(+100)"
-                            Dim Durd = Integer.TryParse(bon.Text, difference)
-                            Dim Dure = Integer.TryParse(100, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 100
                             bon.Text = difference + differencen
 
                         ElseIf dif >= TimeSpan.Parse("00:10:00") And dif < TimeSpan.Parse("00:35:00") Then
                             Variabledurée = "Arrivé en avance(+10)"
-                            Dim Dure = Integer.TryParse(bon.Text, difference)
-                            Dim Duron = Integer.TryParse(10, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 10
                             bon.Text = difference + differencen
 
                         ElseIf dif >= TimeSpan.Parse("00:35:00") Then
                             Variabledurée = "Arrivé trop en avance(+0)"
-                            Dim Dure = Integer.TryParse(bon.Text, difference)
-                            Dim Duron = Integer.TryParse(0, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 0
                             bon.Text = difference + differencen
 
                         End If
@@ -111,8 +108,8 @@ Partial Public Class BC003_ReadingOffsets
 
                         If OACI.Text <> Comb_AR.Text Then
                             VariableArrivée = "Vous n'avez pas atteri sur l'aéroport du plan de vol(-200)"
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(-200, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = -200
                             mal.Text = difference + differencen
 
                         End If
@@ -122,32 +119,32 @@ Partial Public Class BC003_ReadingOffsets
 
                         If VSText.Text > -50 And VSText.Text < -0.5 Then
                             Variableflare = "Excellent atterissage(+50)" & vbLf & "Vs:" + VSText.Text
-                            Dim Dure = Integer.TryParse(bon.Text, difference)
-                            Dim Duron = Integer.TryParse(50, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 50
                             bon.Text = difference + differencen
 
                         ElseIf VSText.Text > -200 And VSText.Text < -50 Then
                             Variableflare = "Bon atterissage (+20)" & vbLf & "Vs:" + VSText.Text
-                            Dim Durél = Integer.TryParse(bon.Text, difference)
-                            Dim Durou = Integer.TryParse(20, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 20
                             bon.Text = difference + differencen
 
                         ElseIf VSText.Text > -300 And VSText.Text < -200 Then
                             Variableflare = "Atterissage moyen (+10) " & vbLf & "Vs:" + VSText.Text
-                            Dim Durbl = Integer.TryParse(bon.Text, difference)
-                            Dim Duror = Integer.TryParse(10, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 10
                             bon.Text = difference + differencen
 
                         ElseIf VSText.Text > -500 And VSText.Text < -300 Then
                             Variableflare = "Atterissage laborieux(+5) " & vbLf & "Vs:" + VSText.Text
-                            Dim Durdl = Integer.TryParse(bon.Text, difference)
-                            Dim Durxr = Integer.TryParse(5, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 5
                             bon.Text = difference + differencen
 
                         ElseIf VSText.Text < -500 Then
                             Variableflare = "Trés mauvais atterissage(-300)" & vbLf & "Vs:" + VSText.Text
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(-300, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = -300
                             mal.Text = difference + differencen
                         End If
 #End Region
@@ -157,22 +154,22 @@ Partial Public Class BC003_ReadingOffsets
                         If ProgressBar2.Value < 100 And ProgressBar2.Value > 0 Then
                             'les differentes variables contre les bonus
                             Variableboisson = "Tous les passagers n'ont pas été servis en boisson(-300)"
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(-300, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = -300
                             mal.Text = difference + differencen
                         End If
                         If ProgressBar3.Value < 100 And ProgressBar3.Value > 0 Then
                             'les differentes variables contre les bonus
                             Variablesandwich = "Tous les passagers n'ont pas été servis en sandwich(-300)"
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(-300, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = -300
                             mal.Text = difference + differencen
                         End If
                         If ProgressBar4.Value < 100 And ProgressBar4.Value > 0 Then
                             'les differentes variables contre les bonus
                             Variablerepas = "Tous les passagers n'ont pas eu leur repas(-300)"
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(-300, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = -300
                             mal.Text = difference + differencen
                         End If
 
@@ -180,14 +177,14 @@ Partial Public Class BC003_ReadingOffsets
                         ' flight time is over 2 hours.
                         If ProgressBar2.Value = 0 And Durée > TimeSpan.Parse("02:00:00") Then
                             Variableboisson = "Les passagers ont eu soif(-300)"
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(-300, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = -300
                             mal.Text = difference + differencen
 
                         ElseIf ProgressBar2.Value = 0 And Durée < TimeSpan.Parse("02:00:00") Then
                             Variableboisson = "Pas de boissons servis au cours du vol : c'est votre choix(0)"
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(0, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = 0
                             mal.Text = difference + differencen
                         End If
 
@@ -195,28 +192,28 @@ Partial Public Class BC003_ReadingOffsets
                         ' hours.
                         If ProgressBar3.Value = 0 And Durée > TimeSpan.Parse("02:00:00") And Durée < TimeSpan.Parse("04:00:00") Then
                             Variablesandwich = "Pas de sandwichs servis au cours du vol : Les passagers ont eu faim(-300)"
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(-300, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = -300
                             mal.Text = difference + differencen
 
                         ElseIf ProgressBar3.Value = 0 And Durée < TimeSpan.Parse("02:00:00") Then
                             Variablesandwich = "Pas de sandwichs servis au cours du vol : c'est votre choix(0)"
-                            Dim Durel = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(0, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = 0
                             mal.Text = difference + differencen
                         End If
 
                         ' Unserved meals are penalised only for flights over 4 hours.
                         If ProgressBar4.Value = 0 And Durée > TimeSpan.Parse("04:00:00") Then
                             Variablerepas = "Pas de repas servis au cours du vol : Les passagers ont eu faim(-300)"
-                            Dim Dure = Integer.TryParse(mal.Text, difference)
-                            Dim Durel = Integer.TryParse(-300, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = -300
                             mal.Text = difference + differencen
 
                         ElseIf ProgressBar4.Value = 0 And Durée < TimeSpan.Parse("04:00:00") Then
                             Variablerepas = "Pas de repas servis au cours du vol : c'est votre choix(0)"
-                            Dim Dure = Integer.TryParse(mal.Text, difference)
-                            Dim Duron = Integer.TryParse(0, differencen)
+                            Integer.TryParse(mal.Text, difference)
+                            differencen = 0
                             mal.Text = difference + differencen
                         End If
 
@@ -225,20 +222,20 @@ Partial Public Class BC003_ReadingOffsets
                         ' 1350.
                         If ProgressBar2.Value = 100 Then
                             Variableboisson = "Tous les passagers ont été servis en boisson(+400)"
-                            Dim Dure = Integer.TryParse(bon.Text, difference)
-                            Dim Duron = Integer.TryParse(400, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 400
                             bon.Text = difference + differencen
                         End If
                         If ProgressBar3.Value = 100 Then
                             Variablesandwich = "Tous les passagers ont été servis en sandwichs(+400)"
-                            Dim Dure = Integer.TryParse(bon.Text, difference)
-                            Dim Duron = Integer.TryParse(400, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 400
                             bon.Text = difference + differencen
                         End If
                         If ProgressBar4.Value = 100 Then
                             Variablerepas = "Tous les passagers ont eu leurs repas(+400)"
-                            Dim Dure = Integer.TryParse(bon.Text, difference)
-                            Dim Duron = Integer.TryParse(400, differencen)
+                            Integer.TryParse(bon.Text, difference)
+                            differencen = 400
                             bon.Text = difference + differencen
                         End If
                         Label45.Text = ""
@@ -275,8 +272,6 @@ Partial Public Class BC003_ReadingOffsets
                         Clients.Text = ""
                         TextBox3.Text = ""
                         lblElapsed.Text = ""
-                        duration.Text = ""
-                        duration.Text = ""
                         duration.Text = ""
                         ' After the reset, the aircraft fields are refilled from the offset
                         ' values.
@@ -337,8 +332,6 @@ Partial Public Class BC003_ReadingOffsets
                     Clients.Text = ""
                     TextBox3.Text = ""
                     lblElapsed.Text = ""
-                    duration.Text = ""
-                    duration.Text = ""
                     duration.Text = ""
                     txtAircraftType.Text = ""
                     TexModelatc.Text = ""
@@ -402,9 +395,9 @@ Partial Public Class BC003_ReadingOffsets
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        ' The list is emptied before plote() runs.
+        ' The list is emptied before LoadPilots() runs.
         Pilot.Items.Clear()
-        Call plote()
+        Call LoadPilots()
     End Sub
 End Class
 End Namespace
