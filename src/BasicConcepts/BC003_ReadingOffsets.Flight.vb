@@ -118,7 +118,7 @@ Partial Public Class BC003_ReadingOffsets
         End Get
     End Property
 
-    Private Sub plote()
+    Private Sub LoadPilots()
 
         ' Load the Airports database
         FSUIPCConnection.AirportsDatabase.Load()
@@ -139,19 +139,19 @@ Partial Public Class BC003_ReadingOffsets
         nearbyAirports = nearbyAirports.InRangeOfNauticalMiles(5)
 
         dataGridView2.DataSource = nearbyAirports
-        Dim sconnetion3 As String = "Data Source=|DataDirectory|Sample.db"
-        Dim oleDbConnection3 As Mono.Data.Sqlite.SqliteConnection = New Mono.Data.Sqlite.SqliteConnection(sconnetion3)
-        oleDbConnection3.Open()
+        Dim connectionString As String = "Data Source=|DataDirectory|Sample.db"
+        Dim connection As Mono.Data.Sqlite.SqliteConnection = New Mono.Data.Sqlite.SqliteConnection(connectionString)
+        connection.Open()
 
-        Dim oleDbCommand15 As Mono.Data.Sqlite.SqliteCommand = New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM PILOTE ORDER BY PILOT ASC", oleDbConnection3)
-        Dim oleDbDataReader15 As Mono.Data.Sqlite.SqliteDataReader = oleDbCommand15.ExecuteReader()
+        Dim pilotsCommand As Mono.Data.Sqlite.SqliteCommand = New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM PILOTE ORDER BY PILOT ASC", connection)
+        Dim pilotsReader As Mono.Data.Sqlite.SqliteDataReader = pilotsCommand.ExecuteReader()
 
 
-        While oleDbDataReader15.Read()
-            Pilot.Items.Add(oleDbDataReader15(1).ToString())
+        While pilotsReader.Read()
+            Pilot.Items.Add(pilotsReader(1).ToString())
         End While
-        oleDbDataReader15.Close()
-        oleDbConnection3.Close()
+        pilotsReader.Close()
+        connection.Close()
 
     End Sub
     Private Sub btnLoad_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -174,35 +174,35 @@ Partial Public Class BC003_ReadingOffsets
 
         ' Row 0 of this grid is read at the end of this method as the default departure airport.
         dataGridView2.DataSource = nearbyAirports
-        Dim sconnetion3 As String = "Data Source=|DataDirectory|Sample.db"
-        Dim oleDbConnection3 As Mono.Data.Sqlite.SqliteConnection = New Mono.Data.Sqlite.SqliteConnection(sconnetion3)
-        oleDbConnection3.Open()
+        Dim connectionString As String = "Data Source=|DataDirectory|Sample.db"
+        Dim connection As Mono.Data.Sqlite.SqliteConnection = New Mono.Data.Sqlite.SqliteConnection(connectionString)
+        connection.Open()
 
         'On remplit les combobox de depart et d'arrivee avec les aeroports, terrain = nom alphabetique
         '---------------------------------------------------------------------------------------------------
-        Dim oleDbCommand2 As Mono.Data.Sqlite.SqliteCommand = New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM OACI ORDER BY terrain ASC", oleDbConnection3)
+        Dim airportsCommand As Mono.Data.Sqlite.SqliteCommand = New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM OACI ORDER BY terrain ASC", connection)
 
-        Dim oleDbCommand15 As Mono.Data.Sqlite.SqliteCommand = New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM PILOTE ORDER BY PILOT ASC", oleDbConnection3)
-        ' A connection has one open reader at a time here, so oleDbDataReader2 is closed before
+        Dim pilotsCommand As Mono.Data.Sqlite.SqliteCommand = New Mono.Data.Sqlite.SqliteCommand("SELECT * FROM PILOTE ORDER BY PILOT ASC", connection)
+        ' A connection has one open reader at a time here, so airportsReader is closed before
         ' the pilot command runs.
-        Dim oleDbDataReader2 As Mono.Data.Sqlite.SqliteDataReader = oleDbCommand2.ExecuteReader()
+        Dim airportsReader As Mono.Data.Sqlite.SqliteDataReader = airportsCommand.ExecuteReader()
 
-        While oleDbDataReader2.Read()
+        While airportsReader.Read()
             ' Column 1 of OACI fills both lists, so departure and destination offer the same
             ' airports in "terrain" order.
-            Comb_DEP.Items.Add(oleDbDataReader2(1).ToString())
-            Comb_AR.Items.Add(oleDbDataReader2(1).ToString())
+            Comb_DEP.Items.Add(airportsReader(1).ToString())
+            Comb_AR.Items.Add(airportsReader(1).ToString())
         End While
-        oleDbDataReader2.Close()
+        airportsReader.Close()
 
-        Dim oleDbDataReader15 As Mono.Data.Sqlite.SqliteDataReader = oleDbCommand15.ExecuteReader()
+        Dim pilotsReader As Mono.Data.Sqlite.SqliteDataReader = pilotsCommand.ExecuteReader()
 
 
-        While oleDbDataReader15.Read()
-            Pilot.Items.Add(oleDbDataReader15(1).ToString())
+        While pilotsReader.Read()
+            Pilot.Items.Add(pilotsReader(1).ToString())
         End While
-        oleDbDataReader15.Close()
-        oleDbConnection3.Close()
+        pilotsReader.Close()
+        connection.Close()
 
         ' With no airport in range, Rows(0) throws. The empty Catch then leaves OACI and Comb_DEP
         ' unchanged.
@@ -276,21 +276,21 @@ Partial Public Class BC003_ReadingOffsets
 
 
         Dim delay As String = duration.Text
-        Dim elapse As String = TextBox3.Text
+        Dim remaining As String = TextBox3.Text
         ' The duration "2:30" parses as 2 h 30 min. TextBox3 holds the remaining time written by
         ' lblElapsed_TextChanged.
         Dim tps1 As TimeSpan = TimeSpan.Parse(delay)
-        Dim ElapseTime As TimeSpan = TimeSpan.Parse(elapse)
+        Dim RemainingTime As TimeSpan = TimeSpan.Parse(remaining)
 
 
-        Dim nb3 As Integer = 1 * ((ElapseTime.Hours * 60 + ElapseTime.Minutes) * 60 + ElapseTime.Seconds)
+        Dim remainingSeconds As Integer = (RemainingTime.Hours * 60 + RemainingTime.Minutes) * 60 + RemainingTime.Seconds
         ' Planned duration in seconds: "2:30" gives (2 * 60 + 30) * 60 = 9000, so the bar gains
         ' one step per one-second tick.
-        Dim nb4 As Integer = 1 * ((tps1.Hours * 60 + tps1.Minutes) * 60 + tps1.Seconds)
+        Dim plannedSeconds As Integer = (tps1.Hours * 60 + tps1.Minutes) * 60 + tps1.Seconds
         Try
 
             ProgressBar1.Minimum = 0
-            ProgressBar1.Maximum = nb4
+            ProgressBar1.Maximum = plannedSeconds
             ' Once Value passes Maximum, the assignment throws ArgumentOutOfRangeException, which
             ' the empty Catch absorbs, and the bar stays full.
             ProgressBar1.Value += 1
@@ -403,7 +403,7 @@ Partial Public Class BC003_ReadingOffsets
     End Sub
     'annulation du vol 
     Private Sub ANNULVOL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ANNULVOL.Click
-        Dim dd As String = CStr(MsgBox("Voulez vous annuler le vol en cours?", MsgBoxStyle.YesNo, "Confirmation Dialog Box"))
+        Dim dd As MsgBoxResult = MsgBox("Voulez vous annuler le vol en cours?", MsgBoxStyle.YesNo, "Confirmation Dialog Box")
         If dd = MsgBoxResult.Yes Then
             ANNULVOL.Text = "Annulation en cours...."
             Timer1.Stop()
