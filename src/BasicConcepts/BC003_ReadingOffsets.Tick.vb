@@ -26,8 +26,8 @@ Partial Public Class BC003_ReadingOffsets
 
         ' The raw value / 256 is then multiplied by 60 and by 3.28084, the metres-to-feet factor.
         ' For example, 1280 / 256 = 5, and 5 * 60 * 3.28084 = 984.25, which is shown as "984".
-        Dim vertient = verticalSpeed.Value / 256
-        Dim feet = (vertient * 60) * 3.28084
+        Dim metresPerSecond = verticalSpeed.Value / 256
+        Dim feet = (metresPerSecond * 60) * 3.28084
         txtVerticalSpeed.Text = feet.ToString("F0")
 
         Dim ispaused As String = If(PAUSEFS.Value = 1, "Yes", "No")
@@ -463,7 +463,6 @@ Partial Public Class BC003_ReadingOffsets
             elapse = _lblElapsed.Text
 
             duration.Text = D1
-            duration.Text = D1
 
             time_Duration = TimeSpan.Parse(D1)
 
@@ -476,7 +475,7 @@ Partial Public Class BC003_ReadingOffsets
 
             ' Continuing that example, (2 * 60 + 15) * 60 + 0 = 8100 seconds. Days in rems are not
             ' counted.
-            timeTotalSeconds = 1 * ((rems.Hours * 60 + rems.Minutes) * 60 + rems.Seconds)
+            timeTotalSeconds = (rems.Hours * 60 + rems.Minutes) * 60 + rems.Seconds
 
             If timeTotalSeconds < 5400 Then
                 DX = 1000

@@ -1,6 +1,5 @@
 Imports FSUIPC
 Imports System.ComponentModel
-Imports System.Data.OleDb
 
 
 Namespace BasicConcepts
