@@ -70,7 +70,7 @@ Public Partial Class DB005_IntegrationWithAITraffic
     ''' are passed.
     ''' </summary>
     Private Function createColumn(ByVal propertyName As String, ByVal width As Integer) As DataGridViewColumn
-        Dim nColumn As DataGridViewColumn = CType(New DataGridViewTextBoxColumn(), DataGridViewColumn)
+        Dim nColumn As DataGridViewColumn = New DataGridViewTextBoxColumn()
 
    		' Must match a property name of the bound items exactly, or the column stays empty.
    		nColumn.DataPropertyName = propertyName
