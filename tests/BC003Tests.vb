@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports FSUIPCExampleCode_VB.BasicConcepts
 
 ''' <summary>
-''' BC003, the cabin-crew flight logger (jobs 13 to 18), as frmMain hosts it, against a stand-in
+''' BC003, the cabin-crew flight logger, as frmMain hosts it, against a stand-in
 ''' folder of the test's own and a flight log database made afresh from Sample.sql.
 ''' </summary>
 Public Class BC003Tests
